@@ -1,0 +1,4 @@
+Partial Class frmSettings
+    Inherits RallaLin.frmFormBase
+
+End Class
