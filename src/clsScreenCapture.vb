@@ -156,15 +156,36 @@ Partial Public Class clsScreenCapture
 
             Dim objCursorInfo As clsCursorInfo = GetCursorInfo()
 
-            ' Every screenshot shares the same clsCursorInfo instance, so disposing one screenshot
-            ' disposes the cursor image for all of them. The cursor point stays in virtual-screen
-            ' coordinates and is not offset per screen.
+            ' Every screenshot shares the same cursor image, so disposing one screenshot disposes
+            ' the cursor image for all of them. The cursor point is moved from virtual-screen
+            ' coordinates into each screen's own.
             For Each objScreen As Screen In Screen.AllScreens
+                Dim objScreenCursorInfo As clsCursorInfo = Nothing
+                If Not IsNothing(objCursorInfo) Then objScreenCursorInfo = New clsCursorInfo(objCursorInfo.Point - New Size(objScreen.Bounds.Location), objCursorInfo.Image)
                 ' A screen whose capture fails is still added, with a Nothing image.
-                objList.Add(New clsScreenshot(GetScreenImage(objScreen), objCursorInfo))
+                objList.Add(New clsScreenshot(GetScreenImage(objScreen), objScreenCursorInfo))
             Next
 
             Return objList
+
+        Catch ex As Exception
+            clsGEH.ErrorHandler(ex)
+            Return Nothing
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Captures the union of all screens as one image. objBounds receives that union in
+    ''' virtual-screen coordinates, so its Location is the image's top-left corner on screen.
+    ''' </summary>
+    Public Shared Function GetAllScreenImage(ByRef objBounds As Rectangle) As Image
+        Try
+            objBounds = Screen.AllScreens(0).Bounds
+            For Each objScreen As Screen In Screen.AllScreens
+                objBounds = Rectangle.Union(objBounds, objScreen.Bounds)
+            Next
+
+            Return GetScreenImage(objBounds.Location, objBounds.Size)
 
         Catch ex As Exception
             clsGEH.ErrorHandler(ex)
@@ -213,6 +234,18 @@ Partial Public Class clsScreenCapture
             End Using
 
         End Using
+    End Function
+
+    ''' <summary>
+    ''' Copies the window's screen rectangle; objTopLeft receives its top-left corner in screen
+    ''' coordinates. Errors reach the caller.
+    ''' </summary>
+    Private Shared Function GetWindowImage(ByVal objHandle As IntPtr, ByRef objTopLeft As Point) As Image
+        Dim objRect As New User32.RECT
+        User32.GetWindowRect(objHandle, objRect)
+
+        objTopLeft = New Point(objRect.Left, objRect.Top)
+        Return GetScreenImage(objTopLeft, New Size(objRect.Right - objRect.Left, objRect.Bottom - objRect.Top))
     End Function
 
     Private Shared Function GetNextWinwow(ByVal objMyHandle As IntPtr) As IntPtr

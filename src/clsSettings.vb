@@ -7,7 +7,7 @@ Imports CounterSoft.Gemini.Commons
 ''' Process-wide settings held in shared fields. Every caller reads and writes the same values, and
 ''' SaveSettings writes them all to SettingsFile at once.
 ''' </summary>
-Public Class clsSettings
+Partial Public Class clsSettings
 
 #Region "Variables"
 
@@ -56,7 +56,7 @@ Public Class clsSettings
     Private Shared mobjServerList As List(Of clsServer)
     Private Shared mblnNoServerMessageAtStart As Boolean
     ''' <summary>
-    ''' Saved exactly as held; SaveSettings renumbers servers but never adjusts this value.
+    ''' SaveSettings renumbers servers and writes the new number of the server held here.
     ''' </summary>
     Private Shared mintSelectedServerIndex As Integer
     ''' <summary>
@@ -543,6 +543,7 @@ Public Class clsSettings
         ' Section and key names form the file's layout, and any reader of Settings.xml must use
         ' the same spelling.
         objSettings.SetSetting("Settings", "LanguageID", mstrLanguageID)
+        objSettings.SetSetting("Settings", "ClientID", mguidClientID.ToString)
 
         ' Keys and modifiers are written as their integer enum values, so renumbering an enum
         ' member changes what a stored number stands for.
@@ -610,14 +611,16 @@ Public Class clsSettings
         ' Entries are renumbered from 1 in sorted order, whatever their stored Index. Servers with
         ' Index 3, 7 and 10 are saved as 1, 2 and 3.
         Dim intServerIndex As Integer = 1
+        Dim intSelectedServerIndex As Integer = 0
         For Each objServer As clsServer In objServerList.Values
+            If objServer.Index = mintSelectedServerIndex Then intSelectedServerIndex = intServerIndex
             ' Each server type's factory writes that server's own fields under the given position.
             clsServerFactoryLoader.GetFactory(objServer.ServerType).SaveServer(objSettings, intServerIndex, objServer)
             intServerIndex += 1
         Next
 
         objSettings.SetSetting("Settings", "NoServerMessageAtStart", mblnNoServerMessageAtStart)
-        objSettings.SetSetting("Settings", "SelectedServerIndex", mintSelectedServerIndex)
+        objSettings.SetSetting("Settings", "SelectedServerIndex", intSelectedServerIndex)
 
         ' Custom commands follow the same scheme. They are sorted by Index, and a repeated Index
         ' throws ArgumentException. They are then written to sections CustomCommand_1 through

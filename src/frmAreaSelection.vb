@@ -136,6 +136,20 @@ Public Class frmAreaSelection
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Wired in New. A left press starts the selection at the pointer with an empty size.
+    ''' </summary>
+    Private Sub frmAreaSelection_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        Try
+            If e.Button = Windows.Forms.MouseButtons.Left Then
+                mblnSelectionExists = True
+                mobjSelectionRect = New Rectangle(e.Location, System.Drawing.Size.Empty)
+            End If
+        Catch ex As Exception
+            ErrorHandler(ex, Me)
+        End Try
+    End Sub
+
     Private Sub frmAreaSelection_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         Try
             If mblnSelectionExists Then

@@ -54,19 +54,19 @@ Public Class frmDoneDoneSelectNewIssueData
             ' the dialog open.
             If Me.DialogResult = Windows.Forms.DialogResult.OK Then
                 If IsNothing(Me.cmbProjects.SelectedItem) Then
-                    MessageBox.Show(Me, GetTranslation(211), "RallaLin", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    MessageBox.Show(Me, clsNLS.NLS.GetTranslation(211), "RallaLin", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Me.cmbProjects.Focus()
                     e.Cancel = True
                 End If
 
                 If IsNothing(Me.cmbPriorities.SelectedItem) Then
-                    MessageBox.Show(Me, GetTranslation(261), "RallaLin", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    MessageBox.Show(Me, clsNLS.NLS.GetTranslation(261), "RallaLin", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Me.cmbPriorities.Focus()
                     e.Cancel = True
                 End If
 
                 If IsNothing(Me.cmbPeoples.SelectedItem) Then
-                    MessageBox.Show(Me, GetTranslation(262), "RallaLin", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    MessageBox.Show(Me, clsNLS.NLS.GetTranslation(262), "RallaLin", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Me.cmbPeoples.Focus()
                     e.Cancel = True
                 End If

@@ -34,7 +34,7 @@ Public Class frmDoneDoneSelectProject
             ' Cancel keeps the dialog open.
             If Me.DialogResult = Windows.Forms.DialogResult.OK Then
                 If IsNothing(Me.cmbProjects.SelectedItem) Then
-                    MessageBox.Show(Me, GetTranslation(211), "RallaLin", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    MessageBox.Show(Me, clsNLS.NLS.GetTranslation(211), "RallaLin", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Me.cmbProjects.Focus()
                     e.Cancel = True
                 End If

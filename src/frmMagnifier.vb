@@ -244,6 +244,29 @@ Public Class frmMagnifier
     End Sub
 
     ''' <summary>
+    ''' The width is kept between 100 and 500, as in the Settings dialog, so the right-button wheel
+    ''' moves it in steps of 50 within that range. The height and the window shape follow the style.
+    ''' </summary>
+    Private Sub SetSize(ByVal intWidth As Integer)
+        Try
+            If intWidth < 100 Then
+                intWidth = 100
+            ElseIf intWidth > 500 Then
+                intWidth = 500
+            End If
+
+            mobjMagnifierSize = New Size(intWidth, GetStyleHeight(intWidth))
+            Me.Size = mobjMagnifierSize
+            Me.Region = GetStyleRegion()
+
+            Me.Invalidate()
+
+        Catch ex As Exception
+            ErrorHandler(ex, Me)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' A style not listed here returns 0.
     ''' </summary>
     Private Function GetStyleHeight(ByVal intWidth As Integer) As Integer

@@ -436,7 +436,7 @@ Public Class frmMain
                             Using mstream As New System.IO.MemoryStream
                                 image.Save(mstream, System.Drawing.Imaging.ImageFormat.Png)
                                 'Create screenshot
-                                mobjLastFileImage = New clsScreenCapture.clsScreenshot(Image.FromStream(mstream), Nothing)
+                                mobjLastFileImage = New clsScreenCapture.clsScreenshot(New Bitmap(Image.FromStream(mstream)), Nothing)
                                 'Init screenshot pavilion
                                 InitScreenshotButtons()
                             End Using
@@ -511,7 +511,7 @@ Public Class frmMain
                             Using mstream As New System.IO.MemoryStream
                                 image.Save(mstream, Imaging.ImageFormat.Png)
                                 'Add image to canvas
-                                Me.uctlCanvas.AddImage(Image.FromStream(mstream))
+                                Me.uctlCanvas.AddImage(New Bitmap(Image.FromStream(mstream)))
                             End Using
                         End Using
                     End Using
@@ -1123,7 +1123,7 @@ Public Class frmMain
 
     Friend Sub SelectAllElements()
         Try
-            Me.uctlCanvas.SelectAllElements()
+            If Me.uctlCanvas.Focused Then Me.uctlCanvas.SelectAllElements()
         Catch objException As System.Exception
             clsGEH.ErrorHandler(objException, Me)
         End Try
@@ -1131,7 +1131,7 @@ Public Class frmMain
 
     Friend Sub CopyToClipboard()
         Try
-            Me.uctlCanvas.CopyToClipboard()
+            If Me.uctlCanvas.Focused Then Me.uctlCanvas.CopyToClipboard()
         Catch objException As System.Exception
             clsGEH.ErrorHandler(objException, Me)
         End Try
@@ -1139,7 +1139,7 @@ Public Class frmMain
 
     Friend Sub PasteFromClipboard()
         Try
-            Me.uctlCanvas.PasteFromClipboard()
+            If Me.uctlCanvas.Focused Then Me.uctlCanvas.PasteFromClipboard()
         Catch objException As System.Exception
             clsGEH.ErrorHandler(objException, Me)
         End Try
@@ -1147,7 +1147,7 @@ Public Class frmMain
 
     Friend Sub RemoveSelectedElements()
         Try
-            Me.uctlCanvas.RemoveSelectedElements()
+            If Me.uctlCanvas.Focused Then Me.uctlCanvas.RemoveSelectedElements()
         Catch objException As System.Exception
             clsGEH.ErrorHandler(objException, Me)
         End Try

@@ -260,7 +260,7 @@ Partial Public Class frmSettings
         End Try
     End Sub
 
-    Private Sub gridCustomCommands_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub gridCustomCommands_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles gridCustomCommands.KeyDown
         Try
             Select Case e.KeyCode
                 Case Keys.N

@@ -962,7 +962,6 @@ Public Class frmStart
             ' The context menu removed in BeginSending is restored.
             NotifyIcon.ContextMenuStrip = mnuNotifyMenu
             tmrSendAnim.Stop()
-            tmrSendAnim.Start()
             ' The tray returns to the idle red bug icon.
             NotifyIcon.Icon = mobjNotifyIcons.Item(enumIconType.RedBug)
 

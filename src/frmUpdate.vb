@@ -243,6 +243,8 @@ Public Class frmUpdate
         Try
             If e.Cancelled Then
                 InitView(enumViewState.DownloadCanceled)
+            ElseIf Not IsNothing(e.Error) Then
+                InitView(enumViewState.NoConnectionToUpdateServer)
             Else
                 'Start the installer
                 InitView(enumViewState.Installing)

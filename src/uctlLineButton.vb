@@ -19,7 +19,7 @@ Public Class uctlLineButton
 
     Private Sub uctlColor_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
         ' Bar centred vertically: width 5 at height 20 spans 7.5 to 12.5.
-        e.Graphics.FillRectangle(Brushes.Black, 3, (Me.Height / 2) - (mintLineWidth / 2), Me.Width - 7, mintLineWidth)
+        e.Graphics.FillRectangle(Brushes.Black, 3, CInt((Me.Height / 2) - (mintLineWidth / 2)), Me.Width - 7, mintLineWidth)
     End Sub
 
 End Class

@@ -1,0 +1,31 @@
+#!/usr/bin/env bash
+# Builds everything, starts the local replacement server (stand-in for the trackers and the update
+# feed), registers the stand-in browser and starts RallaLin under Mono; under Xvfb when no display is
+# set. Extra arguments are passed to the program.
+set -euo pipefail
+cd "$(dirname "$0")"
+root=$(pwd)
+
+dotnet build RallaLin.sln -nologo -v q
+
+run="$root/.run"
+mkdir -p "$run/files" "$run/outbox"
+export MONO_IOMAP=all
+export RALLALIN_SERVER_PORT=${RALLALIN_SERVER_PORT:-8765}
+export RALLALIN_BROWSER_LOG="$run/browser.log"
+export RALLALIN_SKYPE_LOG="$run/skype.log"
+export RALLALIN_OUTBOX="$run/outbox"
+export BROWSER="$root/stubs/Browser/browser.sh"
+
+mono stubs/ReplacementServer/bin/Debug/ReplacementServer.exe --register-update-url --port "$RALLALIN_SERVER_PORT"
+mono stubs/Browser/bin/Debug/Browser.exe --register
+mono stubs/ReplacementServer/bin/Debug/ReplacementServer.exe --port "$RALLALIN_SERVER_PORT" \
+    --data stubs/ReplacementServer/data.xml --files "$run/files" > "$run/server.log" 2>&1 &
+server=$!
+trap 'kill $server 2>/dev/null || true' EXIT
+
+if [ -n "${DISPLAY:-}" ]; then
+    mono src/bin/Debug/RallaLin.exe "$@"
+else
+    xvfb-run -a -s "-screen 0 1280x1024x24" mono src/bin/Debug/RallaLin.exe "$@"
+fi

@@ -1,0 +1,65 @@
+Imports System.Threading
+
+''' <summary>
+''' The tray host as users start it: frmStart as the main form, its menu and timers (JOBS 1, 8-10).
+''' </summary>
+Public Class StartTests
+
+    <Fact>
+    Public Sub StartLoadsSettingsShowsTrayIconAndOffersSettingsWithoutServer()
+        TestEnvironment.UseFreshSettings()
+        Using objWatcher As New DialogWatcher(Function(frm)
+                                                  frm.DialogResult = DialogResult.No
+                                                  Return True
+                                              End Function)
+            Using frm As New frmStart
+                frm.Show()
+                Assert.True(DialogWatcher.WaitFor(Function() objWatcher.Seen.Contains("frmServerListEmpty"), 10))
+                Assert.True(frm.NotifyIcon.Visible)
+                Assert.EndsWith(" " & clsHelper.GetAppVersion(), frm.NotifyIcon.Text)
+                Assert.NotEqual("0", clsHelper.GetAppVersion())
+                Assert.Empty(objWatcher.Messages)
+                frm.Close()
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UpdateCheckFindsNewerVersionAndDownloadsIt()
+        TestEnvironment.UseFreshSettings()
+        clsSettings.LoadSettings()
+        Dim objState As clsUpdateState = clsUpdate.GetUpdateState()
+        Assert.Equal(clsUpdateState.enumUpdateState.UpdateAvailable, objState.State)
+
+        Dim strTarget As String = Path.Combine(Path.GetTempPath(), Path.GetFileName(objState.FileName))
+        File.Delete(strTarget)
+        Using objWatcher As New DialogWatcher(), frm As New frmUpdate
+            frm.Show()
+            Assert.True(frm.cmdUpdate.Visible)
+            frm.cmdUpdate.PerformClick()
+            Assert.True(DialogWatcher.WaitFor(Function() frm.IsDisposed OrElse Not frm.Visible, 20))
+            Assert.True(File.Exists(strTarget))
+            Assert.Empty(objWatcher.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ErrorHandlerLogsAndShowsTheErrorDialog()
+        TestEnvironment.UseFreshSettings()
+        Dim strLog As String = Path.Combine(clsSettings.AppDataPath, "Log", Format(Now, "yyyyMMdd") & ".log")
+        Using objWatcher As New DialogWatcher()
+            clsGEH.ErrorHandler(New InvalidOperationException("broken on purpose"))
+            Assert.Contains(objWatcher.Messages, Function(s) s.Contains("broken on purpose"))
+        End Using
+        Assert.Contains("broken on purpose", File.ReadAllText(strLog))
+    End Sub
+
+    <Fact>
+    Public Sub InfoLinksReachTheBrowser()
+        TestEnvironment.UseFreshSettings()
+        clsSettings.LoadSettings()
+        basGlobal.ShowOnlineHelp()
+        Assert.True(TestEnvironment.WaitForBrowser(basGlobal.HELP_URL))
+    End Sub
+
+End Class
