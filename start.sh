@@ -6,7 +6,7 @@ set -euo pipefail
 cd "$(dirname "$0")"
 root=$(pwd)
 
-dotnet build RallaLin.sln -nologo -v q
+dotnet build RallaLin.slnx -nologo -v q
 
 run="$root/.run"
 mkdir -p "$run/files" "$run/outbox"
@@ -16,6 +16,7 @@ export RALLALIN_BROWSER_LOG="$run/browser.log"
 export RALLALIN_SKYPE_LOG="$run/skype.log"
 export RALLALIN_OUTBOX="$run/outbox"
 export BROWSER="$root/stubs/Browser/browser.sh"
+stubs/printer/setup.sh
 
 mono stubs/ReplacementServer/bin/Debug/ReplacementServer.exe --register-update-url --port "$RALLALIN_SERVER_PORT"
 mono stubs/Browser/bin/Debug/Browser.exe --register

@@ -5,9 +5,9 @@ set -euo pipefail
 cd "$(dirname "$0")"
 root=$(pwd)
 
-dotnet build RallaLin.sln -nologo -v q
+dotnet build RallaLin.slnx -nologo -v q
 
-run="$root/.run"
+run="$root/.run${RALLALIN_RUN_SUFFIX:-}"
 rm -rf "$run"; mkdir -p "$run/files" "$run/outbox"
 export MONO_IOMAP=all
 export RALLALIN_SERVER_PORT=${RALLALIN_SERVER_PORT:-8765}
@@ -17,6 +17,7 @@ export RALLALIN_BROWSER_LOG="$run/browser.log"
 export RALLALIN_SKYPE_LOG="$run/skype.log"
 export RALLALIN_OUTBOX="$run/outbox"
 export BROWSER="$root/stubs/Browser/browser.sh"
+stubs/printer/setup.sh
 
 mono stubs/ReplacementServer/bin/Debug/ReplacementServer.exe --register-update-url --port "$RALLALIN_SERVER_PORT"
 mono stubs/Browser/bin/Debug/Browser.exe --register
@@ -27,7 +28,7 @@ trap 'kill $server 2>/dev/null || true' EXIT
 
 set +e
 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$HOME/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
-    tests/RallaLin.Tests/bin/Debug/RallaLin.Tests.dll -parallel none -noshadow -xml "$run/results.xml" | tee "$run/tests.log"
+    tests/RallaLin.Tests/bin/Debug/RallaLin.Tests.dll -parallel none -noshadow -xml "$run/results.xml" "$@" | tee "$run/tests.log"
 status=${PIPESTATUS[0]}
 set -e
 python3 - "$run/results.xml" <<'PY' || true

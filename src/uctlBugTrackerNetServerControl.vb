@@ -131,7 +131,7 @@ Public Class uctlBugTrackerNetServerControl
 
             ' The Base64 text is URL-encoded because '+', '/' and '=' would otherwise be changed
             ' by form decoding.
-            strBaseedImage = HttpUtility.UrlEncode(clsHelper.ImageToBase64(GetImage, ImageFormat.Png))
+            strBaseedImage = HttpUtility.UrlEncode(clsHelper.ImageToBase64(objImage, ImageFormat.Png))
 
             blnLogin = False
             blnSuccess = False

@@ -253,6 +253,7 @@ Partial Public Class uctlElementoolServerControl
 
                 ' The stream rides on the request context and must be added before AddAttachment,
                 ' while the Using block still holds it open.
+                objStream.Position = 0
                 Dim objAttachment As New Microsoft.Web.Services2.Attachments.Attachment("none", objStream)
                 objElementoolClient.RequestSoapContext.Attachments.Add(objAttachment)
 

@@ -210,7 +210,7 @@ Public Class uctlMantisServerControl
             ' larger than that.
             Using objMemoryStream As New System.IO.MemoryStream(objImage.Size.Height * objImage.Size.Width)
                 objImage.Save(objMemoryStream, Imaging.ImageFormat.Png)
-                btImage = objMemoryStream.GetBuffer()
+                btImage = objMemoryStream.ToArray()
                 objMemoryStream.Close()
             End Using
 

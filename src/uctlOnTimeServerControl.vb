@@ -188,6 +188,7 @@ Public Class uctlOnTimeServerControl
 
         Try
 
+            mblnSendSuccess = False
             Dim intSendID As Integer
 
             ' Any exception from the lookup ends up in the Catch blocks below and becomes a user

@@ -130,12 +130,14 @@ Public Class uctlSpiraTestServerControl
                     blnSuccess = objSpiraTestService.Authenticate(mstrUserName, mstrPassword)
 
                     'Once authenticated, cache the login user setting and data
-                    objServer.UseLoginUser = mblnRememberUser
-                    If mblnRememberUser Then
-                        objServer.UserName = mstrUserName
-                        objServer.Password = mstrPassword
+                    If blnSuccess Then
+                        objServer.UseLoginUser = mblnRememberUser
+                        If mblnRememberUser Then
+                            objServer.UserName = mstrUserName
+                            objServer.Password = mstrPassword
+                        End If
+                        clsSettings.SaveSettings()
                     End If
-                    clsSettings.SaveSettings()
 
                 Catch ex As System.Web.Services.Protocols.SoapHeaderException
 

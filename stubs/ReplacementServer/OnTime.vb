@@ -59,9 +59,15 @@ Public Module basOnTime
         Dim strKind As String = ChildText(objAttachment, "SourceType")
         Dim objItem As clsIssue = basState.FindIssue("OnTime", ChildInt(objAttachment, "SourceId"), strKind)
         If objItem Is Nothing Then Return basSoap.Fault(strKind & " " & ChildInt(objAttachment, "SourceId") & " does not exist.")
-        basState.AddComment(objItem, ChildText(objAttachment, "Description"))
         basState.AttachFile(objItem, ChildText(objAttachment, "FileName"), ChildBytes(objAttachment, "FileData"))
-        Return basSoap.LiteralResponse(NS, "AddAttachment", "<AddAttachmentResult>" & objItem.Files.Count & "</AddAttachmentResult>")
+        Return basSoap.LiteralResponse(NS, "AddAttachment", "<AddAttachmentResult>" & AttachmentCount() & "</AddAttachmentResult>")
+    End Function
+
+    ''' <summary>The number of attachments stored on OnTime items, the last one's ID.</summary>
+    Private Function AttachmentCount() As Integer
+        SyncLock basState.Lock
+            Return basState.Issues.Where(Function(x) x.Tracker = "OnTime").Sum(Function(x) x.Files.Count)
+        End SyncLock
     End Function
 
 End Module

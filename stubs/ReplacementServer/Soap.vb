@@ -145,13 +145,24 @@ Public Module basSoap
     ''' A DataSet as an .asmx writes it inside a result element: its schema, then a diffgram.
     ''' </summary>
     Public Function DataSetXml(ByVal objDataSet As DataSet) As String
-        Dim objText As New StringWriter
-        Dim objSettings As New XmlWriterSettings With {.OmitXmlDeclaration = True, .ConformanceLevel = ConformanceLevel.Fragment}
-        Using objWriter As XmlWriter = XmlWriter.Create(objText, objSettings)
+        Dim objSettings As New XmlWriterSettings With {.OmitXmlDeclaration = True}
+        Dim objSchema As New StringWriter
+        Using objWriter As XmlWriter = XmlWriter.Create(objSchema, objSettings)
             objDataSet.WriteXmlSchema(objWriter)
+        End Using
+        Dim objData As New StringWriter
+        Using objWriter As XmlWriter = XmlWriter.Create(objData, objSettings)
             objDataSet.WriteXml(objWriter, XmlWriteMode.DiffGram)
         End Using
-        Return objText.ToString
+        Dim strData As String = objData.ToString
+        If objDataSet.Namespace = "" Then
+            ' Inside the reply the data would take the wrapper's default namespace, so it is set
+            ' back to none, as an .asmx writes it.
+            Dim strRoot As String = "<" & objDataSet.DataSetName & ">"
+            Dim intRoot As Integer = strData.IndexOf(strRoot)
+            If intRoot >= 0 Then strData = strData.Substring(0, intRoot) & "<" & objDataSet.DataSetName & " xmlns="""">" & strData.Substring(intRoot + strRoot.Length)
+        End If
+        Return objSchema.ToString & strData
     End Function
 
 End Module

@@ -226,6 +226,15 @@ Public Class EditorTests
                 objColor = Pixel(frm, 82, 42)
                 Assert.True(objColor.B > objColor.R)
 
+                ' A right click opens the element's properties window; its button brings red to the front
+                Mouse(frm.uctlCanvas, "OnMouseDown", MouseButtons.Right, 65, 25)
+                Mouse(frm.uctlCanvas, "OnMouseUp", MouseButtons.Right, 65, 25)
+                Dim frmHighlight As frmPropertiesHighlight = Application.OpenForms.OfType(Of frmPropertiesHighlight)().Single()
+                Assert.True(frmHighlight.Visible)
+                Press(frmHighlight.cmdBringToFront)
+                objColor = Pixel(frm, 82, 42)
+                Assert.True(objColor.R > objColor.B)
+
                 ' Move blue by dragging its middle, then enlarge it by its bottom-right corner
                 Drag(frm, 95, 55, 95, 30)
                 Assert.True(IsWhite(Pixel(frm, 105, 65)))

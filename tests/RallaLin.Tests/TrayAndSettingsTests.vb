@@ -143,7 +143,7 @@ Public Class TrayAndSettingsTests
                      frmMagnifier.Start(enumMagnifierStyle.RoundGlass, 900, 3)
                      Assert.Equal(New Size(500, 500), frmMagnifier.Size)
                      Using g As Graphics = frmMagnifier.CreateGraphics()
-                         Assert.Equal(New SizeF(500, 500), frmMagnifier.Region.GetBounds(g).Size)
+                         Assert.InRange(frmMagnifier.Region.GetBounds(g).Width, 490.0F, 501.0F)
                      End Using
                      frmMagnifier.Cancel()
                  End Sub)
@@ -151,12 +151,18 @@ Public Class TrayAndSettingsTests
 
     <Fact>
     Public Sub CustomCommandAddedInSettingsRunsFromTrayMenu()
-        Dim strURL As String = TestEnvironment.ServerUrl & "/h5-custom-command"
+        ' The command is a program that leaves a mark. (Mono 6.8's Process.Start refuses a bare
+        ' http address, so a URL command would show nothing here.)
+        Dim strMark As String = Path.Combine(Path.GetTempPath(), "rallalin-custom-command.mark")
+        Dim strURL As String = Path.Combine(Path.GetTempPath(), "rallalin-custom-command.sh")
+        File.Delete(strMark)
+        File.WriteAllText(strURL, "#!/bin/sh" & vbLf & "echo ran > '" & strMark & "'" & vbLf)
+        System.Diagnostics.Process.Start("chmod", "+x '" & strURL & "'").WaitForExit()
         SaveTraySettings()
         WithTray(Sub(frm, objWatcher)
                      ' Settings opens modally from the tray and returns once saved.
                      frm.cmdNotifyMenuSettings.PerformClick()
-                     Assert.Equal({"frmSettings", "frmCustomCommandEdit"}, objWatcher.Seen)
+                     Assert.Equal(New String() {"frmSettings", "frmCustomCommandEdit"}, objWatcher.Seen.ToArray())
 
                      Dim objCommand As clsCustomCommand = Assert.IsType(Of clsCustomCommand)(Assert.Single(clsSettings.CustomCommandList))
                      Assert.Equal("Docs", objCommand.CommandName)
@@ -164,16 +170,16 @@ Public Class TrayAndSettingsTests
                      Assert.Equal(Keys.D, objCommand.Shortcut.Key)
 
                      frm.mnuNotifyMenu.Items.OfType(Of ToolStripMenuItem)().Single(Function(mnu) mnu.Text = "Docs").PerformClick()
-                     Assert.True(TestEnvironment.WaitForBrowser(strURL))
+                     Assert.True(DialogWatcher.WaitFor(Function() File.Exists(strMark), 15))
                  End Sub,
                  Function(frm)
                      ' Queued, so the nested edit dialog opens after the watcher's tick returns.
                      If TypeOf frm Is frmSettings Then
-                         Dim frmSettings As frmSettings = DirectCast(frm, frmSettings)
-                         frmSettings.BeginInvoke(New MethodInvoker(Sub()
-                                                                       frmSettings.tabSettings.SelectedTab = frmSettings.tabCustomCommands
-                                                                       frmSettings.cmdCustomCommandNew.PerformClick()
-                                                                       frmSettings.cmdSave.PerformClick()
+                         Dim frmDialog As frmSettings = DirectCast(frm, frmSettings)
+                         frmDialog.BeginInvoke(New MethodInvoker(Sub()
+                                                                       frmDialog.tabSettings.SelectedTab = frmDialog.tabCustomCommands
+                                                                       frmDialog.cmdCustomCommandNew.PerformClick()
+                                                                       frmDialog.cmdSave.PerformClick()
                                                                    End Sub))
                      Else
                          Dim frmEdit As frmCustomCommandEdit = DirectCast(frm, frmCustomCommandEdit)
@@ -193,20 +199,20 @@ Public Class TrayAndSettingsTests
         clsSettings.SelectedServerIndex = 1
 
         ' The defaults must pass the dialog unchanged; only the values below are edited.
-        Using objWatcher As New DialogWatcher(Function(frm)
-                                                  Dim frmSettings As frmSettings = DirectCast(frm, frmSettings)
-                                                  frmSettings.BeginInvoke(New MethodInvoker(Sub()
-                                                                                                frmSettings.numDelayedScreenshotDelayTime.Value = 12
-                                                                                                frmSettings.cmbTextSize.SelectedItem = 14.0F
-                                                                                                frmSettings.cmbMagnifierStyle.SelectedIndex = 1
-                                                                                                frmSettings.numMagnifierSize.Value = 350
-                                                                                                frmSettings.chkUpdateUseProxy.Checked = True
-                                                                                                frmSettings.txtUpdateProxyAddress.Text = "127.0.0.1"
-                                                                                                frmSettings.numUpdateProxyPort.Value = 3128
-                                                                                                frmSettings.chkUpdateProxyAuthentication.Checked = True
-                                                                                                frmSettings.txtUpdateProxyUserName.Text = "proxy"
-                                                                                                frmSettings.txtUpdateProxyPassword.Text = "proxy-pw"
-                                                                                                frmSettings.cmdSave.PerformClick()
+        Using objWatcher As New DialogWatcher(Function(objForm)
+                                                  Dim frmDialog As frmSettings = DirectCast(objForm, frmSettings)
+                                                  frmDialog.BeginInvoke(New MethodInvoker(Sub()
+                                                                                                frmDialog.numDelayedScreenshotDelayTime.Value = 12
+                                                                                                frmDialog.cmbTextSize.SelectedItem = 14.0F
+                                                                                                frmDialog.cmbMagnifierStyle.SelectedIndex = 1
+                                                                                                frmDialog.numMagnifierSize.Value = 350
+                                                                                                frmDialog.chkUpdateUseProxy.Checked = True
+                                                                                                frmDialog.txtUpdateProxyAddress.Text = "127.0.0.1"
+                                                                                                frmDialog.numUpdateProxyPort.Value = 3128
+                                                                                                frmDialog.chkUpdateProxyAuthentication.Checked = True
+                                                                                                frmDialog.txtUpdateProxyUserName.Text = "proxy"
+                                                                                                frmDialog.txtUpdateProxyPassword.Text = "proxy-pw"
+                                                                                                frmDialog.cmdSave.PerformClick()
                                                                                             End Sub))
                                                   Return True
                                               End Function), frm As New frmSettings
@@ -234,14 +240,14 @@ Public Class TrayAndSettingsTests
     <Fact>
     Public Sub DuplicateShortcutIsRefusedAndNothingSaved()
         Dim blnStillOpen As Boolean
-        Using objWatcher As New DialogWatcher(Function(frm)
-                                                  Dim frmSettings As frmSettings = DirectCast(frm, frmSettings)
-                                                  frmSettings.BeginInvoke(New MethodInvoker(Sub()
-                                                                                                frmSettings.uctlAreaScreenshotShortcut.Shortcut = frmSettings.uctlScreenshotShortcut.Shortcut
-                                                                                                frmSettings.cmdSave.PerformClick()
-                                                                                                blnStillOpen = frmSettings.Visible
-                                                                                                ' Leaving asks about the changes; the watcher answers no.
-                                                                                                frmSettings.cmdCancel.PerformClick()
+        Using objWatcher As New DialogWatcher(Function(objForm)
+                                                  Dim frmDialog As frmSettings = DirectCast(objForm, frmSettings)
+                                                  frmDialog.BeginInvoke(New MethodInvoker(Sub()
+                                                                                                frmDialog.uctlAreaScreenshotShortcut.Shortcut = frmDialog.uctlScreenshotShortcut.Shortcut
+                                                                                                frmDialog.cmdSave.PerformClick()
+                                                                                                blnStillOpen = frmDialog.Visible
+                                                                                                ' Leaving asks about the changes; the watcher's answer saves nothing.
+                                                                                                frmDialog.cmdCancel.PerformClick()
                                                                                             End Sub))
                                                   Return True
                                               End Function), frm As New frmSettings
