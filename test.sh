@@ -18,6 +18,8 @@ export RALLALIN_SKYPE_LOG="$run/skype.log"
 export RALLALIN_OUTBOX="$run/outbox"
 export BROWSER="$root/stubs/Browser/browser.sh"
 stubs/printer/setup.sh
+# Mono's file dialogs open on the desktop folder and complain when a fresh machine has none.
+mkdir -p "$HOME/Desktop"
 
 mono stubs/ReplacementServer/bin/Debug/ReplacementServer.exe --register-update-url --port "$RALLALIN_SERVER_PORT"
 mono stubs/Browser/bin/Debug/Browser.exe --register
@@ -27,8 +29,8 @@ server=$!
 trap 'kill $server 2>/dev/null || true' EXIT
 
 set +e
-xvfb-run -a -s "-screen 0 1280x1024x24" mono "$HOME/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
-    tests/RallaLin.Tests/bin/Debug/RallaLin.Tests.dll -parallel none -noshadow -xml "$run/results.xml" "$@" | tee "$run/tests.log"
+timeout 1500 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$HOME/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
+    tests/RallaLin.Tests/bin/Debug/RallaLin.Tests.dll -parallel none -noshadow -verbose -xml "$run/results.xml" "$@" | tee "$run/tests.log"
 status=${PIPESTATUS[0]}
 set -e
 python3 - "$run/results.xml" <<'PY' || true

@@ -96,7 +96,7 @@ Partial Class frmDoneDoneSelectNewIssueData
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(66, 13)
         Me.Label2.TabIndex = 35
-        Me.Label2.Tag = "250"
+        Me.Label2.Tag = "291"
         Me.Label2.Text = "Priority level:"
         '
         'cmbPeoples

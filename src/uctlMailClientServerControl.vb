@@ -92,7 +92,7 @@ Public Class uctlMailClientServerControl
 
             ' Temp path plus "RallaLin_" and a GUID without hyphens; the extension follows the
             ' file type. Any other file type leaves no file written.
-            Dim file As String = System.IO.Path.GetTempPath & "\RallaLin_" & System.Guid.NewGuid.ToString.Replace("-", "")
+            Dim file As String = System.IO.Path.GetFullPath(System.IO.Path.GetTempPath & "\RallaLin_" & System.Guid.NewGuid.ToString.Replace("-", ""))
 
             'Save to file
             Select Case objServer.FileType

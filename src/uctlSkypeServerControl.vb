@@ -54,7 +54,7 @@ Public Class uctlSkypeServerControl
         Try
             ' Example name: RallaLin_ followed by the 32 hex digits of the Guid without
             ' hyphens, then .png.
-            Dim strFilePath As String = IO.Path.GetTempPath() & "\RallaLin_" & Guid.NewGuid.ToString.Replace("-", "") & ".png"
+            Dim strFilePath As String = IO.Path.GetFullPath(IO.Path.GetTempPath() & "\RallaLin_" & Guid.NewGuid.ToString.Replace("-", "") & ".png")
             objImage.Save(strFilePath, Imaging.ImageFormat.Png)
             ' If the executable is missing, the image is already saved. Exit Sub skips the cleanup
             ' below, so the file stays until a later successful send.

@@ -29,7 +29,7 @@ Public Class SendHarness
         clsSettings.LoadSettings()
         clsSettings.ServerList = New List(Of clsServer) From {objServer}
         clsSettings.SelectedServerIndex = objServer.Index
-        Using frm As New frmMain
+        Using objWatcher As New DialogWatcher(answer), frm As New frmMain
             frm.Init()
             frm.SetAreaScreenshot(TestImage())
             frm.FormShow()
@@ -39,13 +39,14 @@ Public Class SendHarness
                                            objResult.Success = e.SuccessSend
                                            blnDone = True
                                        End Sub
-            Using objWatcher As New DialogWatcher(answer)
-                Find(Of Button)(ctl, "cmdSend").PerformClick()
-                DialogWatcher.WaitFor(Function() blnDone, 60)
-                DialogWatcher.WaitFor(Function() False, 1)
-                objResult.Messages.AddRange(objWatcher.Messages)
-                objResult.Seen.AddRange(objWatcher.Seen)
-            End Using
+            Find(Of Button)(ctl, "cmdSend").PerformClick()
+            DialogWatcher.WaitFor(Function() blnDone, 60)
+            DialogWatcher.WaitFor(Function() False, 1)
+            objResult.Messages.AddRange(objWatcher.Messages)
+            objResult.Seen.AddRange(objWatcher.Seen)
+            ' The factory keeps one send control for the program's life (as its one frmMain does):
+            ' take it off this form before it is disposed, so the next send of the type can use it.
+            frm.uctlServerControlSelection.InitServer(New List(Of clsServer))
         End Using
         Return objResult
     End Function

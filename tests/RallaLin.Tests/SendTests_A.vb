@@ -284,6 +284,23 @@ Public Class SendTests_A
         Assert.True(TestEnvironment.WaitForBrowser(URL(objServer) & "/p/DEMO/WorkItem/1.aspx"))
     End Sub
 
+    <Fact>
+    Public Sub SharpForgeWrongPasswordShowsLoginAgain()
+        Dim intJournal As Integer = SendHarness.Journal().Length
+        Dim objLogins As New List(Of Boolean)
+
+        Dim objResult As SendHarness = SendHarness.Send(NewServer("SharpForge"),
+            Sub(ctl)
+                SendHarness.Find(Of RadioButton)(ctl, "optSendAttach").Checked = True
+                SendHarness.Find(Of NumericUpDown)(ctl, "numWorkItemId").Value = 1
+            End Sub, LoginAnswer(True, objLogins))
+
+        ' The upload answers InvalidCredentials; the second login form shows its message.
+        Assert.Equal(New Boolean() {False, True}, objLogins.ToArray)
+        Assert.True(objResult.Success, String.Join(vbLf, objResult.Messages))
+        Assert.Single(JournalSince(intJournal))
+    End Sub
+
 #End Region
 
 #Region "Gemini"

@@ -82,11 +82,11 @@ Public Class SendTests_B
 
     <Fact>
     Public Sub Mantis_NewIssue_WithCategory()
-        Dim ctlSend As uctlServerControl = Nothing
+        Dim numBugID As NumericUpDown = Nothing
         Dim strCategory As String = Nothing
         Dim strJournal() As String = SendOK(NewServer("MantisBT", "/mantis"),
             Sub(ctl)
-                ctlSend = ctl
+                numBugID = SendHarness.Find(Of NumericUpDown)(ctl, "numAttachBugID")
                 SendHarness.Find(Of RadioButton)(ctl, "optSendNew").Checked = True
                 SendHarness.Find(Of TextBox)(ctl, "txtComment").Text = "Mantis screenshot"
             End Sub,
@@ -102,7 +102,7 @@ Public Class SendTests_B
         Assert.Equal("User interface", strCategory)
         Dim strIssue As String = NewIssue(strJournal, "Mantis")
         AssertAttachment(strJournal, "Mantis", strIssue)
-        Assert.Equal(CDec(strIssue), SendHarness.Find(Of NumericUpDown)(ctlSend, "numAttachBugID").Value)
+        Assert.Equal(CDec(strIssue), numBugID.Value)
         AssertBrowser(TestEnvironment.ServerUrl & "/mantis/view.php?id=" & strIssue)
     End Sub
 
@@ -278,33 +278,33 @@ Public Class SendTests_B
 
     <Fact>
     Public Sub Elementool_NewIssue_ThroughProxy()
-        Dim ctlSend As uctlServerControl = Nothing
+        Dim numIssueID As NumericUpDown = Nothing
         Dim strJournal() As String = SendOK(NewServer("Elementool", ""),
             Sub(ctl)
-                ctlSend = ctl
+                numIssueID = SendHarness.Find(Of NumericUpDown)(ctl, "numAttachIssueID")
                 SendHarness.Find(Of RadioButton)(ctl, "optSendNew").Checked = True
                 SendHarness.Find(Of TextBox)(ctl, "txtComment").Text = "Elementool screenshot"
             End Sub)
 
         Dim strIssue As String = NewIssue(strJournal, "Elementool")
         AssertAttachment(strJournal, "Elementool", strIssue)
-        Assert.Equal(CDec(strIssue), SendHarness.Find(Of NumericUpDown)(ctlSend, "numAttachIssueID").Value)
+        Assert.Equal(CDec(strIssue), numIssueID.Value)
         AssertBrowser("http://www.elementool.com/Services/Common/quickview.aspx?usrname=alice&accntname=acme&issueno=" & strIssue)
     End Sub
 
     <Fact>
     Public Sub Elementool_AttachToIssue_ThroughProxy()
-        Dim ctlSend As uctlServerControl = Nothing
+        Dim numIssueID As NumericUpDown = Nothing
         Dim strJournal() As String = SendOK(NewServer("Elementool", ""),
             Sub(ctl)
-                ctlSend = ctl
+                numIssueID = SendHarness.Find(Of NumericUpDown)(ctl, "numAttachIssueID")
                 SendHarness.Find(Of RadioButton)(ctl, "optSendAttach").Checked = True
-                SendHarness.Find(Of NumericUpDown)(ctl, "numAttachIssueID").Value = 1
+                numIssueID.Value = 1
             End Sub)
 
         Assert.Single(strJournal)
         AssertAttachment(strJournal, "Elementool", "1")
-        Assert.Equal(1D, SendHarness.Find(Of NumericUpDown)(ctlSend, "numAttachIssueID").Value)
+        Assert.Equal(1D, numIssueID.Value)
         AssertBrowser("http://www.elementool.com/Services/Common/quickview.aspx?usrname=alice&accntname=acme&issueno=1")
     End Sub
 

@@ -161,22 +161,29 @@ Public Class ServerConfigureTests
         Dim blnOK As Boolean
         Dim lstOpenAfterOK As New List(Of Boolean)
 
+        ' One step per watcher tick: the OK click is posted, so that the hint's message box opens
+        ' outside the tick and the watcher can close it; no step runs while a message box is open.
+        Dim intStep As Integer = 0
         Using objWatcher As New DialogWatcher(
             Function(frm)
+                If Application.OpenForms.Cast(Of Form)().Any(Function(f) f.GetType().Name = "MessageBoxForm") Then Return False
+                Select Case intStep
+                    Case 1
+                        lstOpenAfterOK.Add(frm.Visible)
+                        frm.Controls.Find("txtURL", True).Single().Text = URL
+                        DirectCast(frm.Controls.Find("chkUseProxy", True).Single(), CheckBox).Checked = True
+                    Case 2
+                        lstOpenAfterOK.Add(frm.Visible)
+                        frm.Controls.Find("txtProxyAddress", True).Single().Text = "proxy.local"
+                        DirectCast(frm.Controls.Find("chkUseLoginUser", True).Single(), CheckBox).Checked = True
+                    Case 3
+                        lstOpenAfterOK.Add(frm.Visible)
+                        frm.Controls.Find("txtUserName", True).Single().Text = "tester"
+                End Select
+                intStep += 1
                 Dim cmdOK As Button = DirectCast(frm.Controls.Find("cmdOK", True).Single(), Button)
-                cmdOK.PerformClick()
-                lstOpenAfterOK.Add(frm.Visible)
-                frm.Controls.Find("txtURL", True).Single().Text = URL
-                DirectCast(frm.Controls.Find("chkUseProxy", True).Single(), CheckBox).Checked = True
-                cmdOK.PerformClick()
-                lstOpenAfterOK.Add(frm.Visible)
-                frm.Controls.Find("txtProxyAddress", True).Single().Text = "proxy.local"
-                DirectCast(frm.Controls.Find("chkUseLoginUser", True).Single(), CheckBox).Checked = True
-                cmdOK.PerformClick()
-                lstOpenAfterOK.Add(frm.Visible)
-                frm.Controls.Find("txtUserName", True).Single().Text = "tester"
-                cmdOK.PerformClick()
-                Return True
+                frm.BeginInvoke(New MethodInvoker(AddressOf cmdOK.PerformClick))
+                Return intStep > 3
             End Function)
 
             blnOK = objFactory.NewServer(Nothing, 1, objServer)

@@ -24,16 +24,25 @@ Public NotInheritable Class DialogWatcher
     End Sub
 
     Private Sub mtmrWatch_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles mtmrWatch.Tick
+        ' A timer does not tick again while its own handler runs, so a fresh one watches on while an
+        ' answer below opens a dialog in turn.
+        Dim tmrDone As System.Windows.Forms.Timer = mtmrWatch
+        mtmrWatch = New System.Windows.Forms.Timer With {.Interval = 100}
+        mtmrWatch.Start()
+        tmrDone.Stop()
+        tmrDone.Dispose()
         For Each frm As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If mobjHandled.Contains(frm) OrElse Not frm.Visible Then Continue For
             If TypeOf frm Is frmGEH Then
                 mobjHandled.Add(frm)
                 Dim ex As Exception = CType(GetType(frmGEH).GetField("mobjException", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm), Exception)
                 Messages.Add("error: " & ex.ToString())
+                Console.WriteLine("    error dialog: " & Messages.Last())
                 frm.Close()
             ElseIf frm.GetType().Name = "MessageBoxForm" Then
                 mobjHandled.Add(frm)
                 Messages.Add(String.Join(" ", frm.Controls.Cast(Of Control)().Select(Function(c) c.Text)) & " " & GetMessageBoxText(frm))
+                Console.WriteLine("    message box: " & Messages.Last())
                 frm.DialogResult = DialogResult.OK
                 frm.Close()
             ElseIf frm.Modal AndAlso mobjAnswer IsNot Nothing Then
