@@ -1,13 +1,19 @@
 ''' <summary>
 ''' Edit dialog for a BugTracker.NET server: name and URL, proxy and stored login.
-''' The factory reads the properties after an OK close.
+''' The factory reads the properties after an OK close. The DoneDone, Gemini, JIRA, MantisBT,
+''' SpiraTest, Elementool, SharpForge and FogBugz edit dialogs inherit this form.
 ''' </summary>
 Public Class frmBugTrackerNetServerEdit
 
-    Private mobjServer As clsBugTrackerNetServer
-    Private mobjServerFactory As clsBugTrackerNetServerFactory
+    ' Late bound: every tracker's server class has the same properties.
+    Private mobjServer As Object
+    Private mobjServerFactory As clsServerFactory
 
-    Sub New(ByVal objServer As clsBugTrackerNetServer, ByVal objServerFactory As clsBugTrackerNetServerFactory)
+    ' Elementool keeps an account name where the others keep the URL.
+    Protected mstrAddressProperty As String = "URL"
+    Protected mintAddressMessage As Integer = 191
+
+    Sub New(ByVal objServer As clsServer, ByVal objServerFactory As clsServerFactory)
 
         mobjServer = objServer
         mobjServerFactory = objServerFactory
@@ -73,13 +79,18 @@ Public Class frmBugTrackerNetServerEdit
 
                 'Fill in the form with server details
                 Me.txtServerName.Text = mobjServer.ServerName
-                Me.txtURL.Text = mobjServer.URL
-                Me.chkUseProxy.Checked = mobjServer.UseProxy
-                Me.txtProxyAddress.Text = mobjServer.ProxyAddress
-                Me.numProxyPort.Value = mobjServer.ProxyPort
-                Me.chkUseLoginUser.Checked = mobjServer.UseLoginUser
-                Me.txtUserName.Text = mobjServer.UserName
-                Me.txtPassword.Text = mobjServer.Password
+                Me.txtURL.Text = CallByName(mobjServer, mstrAddressProperty, CallType.Get)
+                ' SharpForge and FogBugz remove the boxes their servers have no settings for.
+                If Me.Controls.Contains(Me.grpProxy) Then
+                    Me.chkUseProxy.Checked = mobjServer.UseProxy
+                    Me.txtProxyAddress.Text = mobjServer.ProxyAddress
+                    Me.numProxyPort.Value = mobjServer.ProxyPort
+                End If
+                If Me.Controls.Contains(Me.grpLogin) Then
+                    Me.chkUseLoginUser.Checked = mobjServer.UseLoginUser
+                    Me.txtUserName.Text = mobjServer.UserName
+                    Me.txtPassword.Text = mobjServer.Password
+                End If
 
             Else
                 Me.txtServerName.Text = mobjServerFactory.ServerTypeName
@@ -119,7 +130,7 @@ Public Class frmBugTrackerNetServerEdit
                 End If
 
                 If Me.txtURL.Text.Length = 0 Then
-                    MessageBox.Show(Me, clsNLS.NLS.GetTranslation(191), "RallaLin", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    MessageBox.Show(Me, clsNLS.NLS.GetTranslation(mintAddressMessage), "RallaLin", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Me.txtURL.Focus()
                     e.Cancel = True
                     Exit Sub

@@ -1,168 +1,27 @@
 ''' <summary>
-''' Edit dialog for an Elementool server: name and account name, proxy and stored login.
-''' The factory reads the properties after an OK close.
+''' Edit dialog for an Elementool server: the BugTracker.NET form (proxy and stored login) with
+''' the account name in place of the URL.
 ''' </summary>
 Public Class frmElementoolServerEdit
-
-    Private mobjServer As clsElementoolServer
-    Private mobjServerFactory As clsElementoolServerFactory
+    Inherits frmBugTrackerNetServerEdit
 
     Sub New(ByVal objServer As clsElementoolServer, ByVal objServerFactory As clsElementoolServerFactory)
 
-        mobjServer = objServer
-        mobjServerFactory = objServerFactory
+        MyBase.New(objServer, objServerFactory)
 
-        ' This call is required by the Windows Form Designer.
-        InitializeComponent()
+        Me.Text = "Elementool"
+        Me.Label2.Tag = "278"
+        Me.Label2.Text = "Account"
+        Me.txtURL.Name = "txtAccountName"
+        mstrAddressProperty = "AccountName"
+        mintAddressMessage = 286
 
     End Sub
-
-    Public ReadOnly Property ServerName() As String
-        Get
-            Return Me.txtServerName.Text
-        End Get
-    End Property
 
     Public ReadOnly Property AccountName() As String
         Get
-            Return Me.txtAccountName.Text
+            Return Me.txtURL.Text
         End Get
     End Property
-
-    Public ReadOnly Property UseProxy() As Boolean
-        Get
-            Return Me.chkUseProxy.Checked
-        End Get
-    End Property
-
-    Public ReadOnly Property ProxyAddress() As String
-        Get
-            Return Me.txtProxyAddress.Text
-        End Get
-    End Property
-
-    Public ReadOnly Property ProxyPort() As Integer
-        Get
-            Return CInt(Me.numProxyPort.Value)
-        End Get
-    End Property
-
-    Public ReadOnly Property UseLoginUser() As Boolean
-        Get
-            Return Me.chkUseLoginUser.Checked
-        End Get
-    End Property
-
-    Public ReadOnly Property UserName() As String
-        Get
-            Return Me.txtUserName.Text
-        End Get
-    End Property
-
-    Public ReadOnly Property Password() As String
-        Get
-            Return Me.txtPassword.Text
-        End Get
-    End Property
-
-    Private Sub frmElementoolServerEdit_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Try
-
-            ' Nothing means a new server, whose name is prefilled with the factory's type name.
-            If IsNothing(mobjServer) = False Then
-
-                'Fill in the form with server details
-                Me.txtServerName.Text = mobjServer.ServerName
-                Me.txtAccountName.Text = mobjServer.AccountName
-                Me.chkUseProxy.Checked = mobjServer.UseProxy
-                Me.txtProxyAddress.Text = mobjServer.ProxyAddress
-                Me.numProxyPort.Value = mobjServer.ProxyPort
-                Me.chkUseLoginUser.Checked = mobjServer.UseLoginUser
-                Me.txtUserName.Text = mobjServer.UserName
-                Me.txtPassword.Text = mobjServer.Password
-
-            Else
-                Me.txtServerName.Text = mobjServerFactory.ServerTypeName
-
-            End If
-
-            InitEnabled()
-
-            'Translate
-            clsNLS.NLS.Translate(Me)
-
-        Catch ex As Exception
-            clsGEH.ErrorHandler(ex, Me)
-        End Try
-    End Sub
-
-    Private Sub frmElementoolServerEdit_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        Try
-
-            ' Validation runs only when the dialog closes with OK, so Cancel or the close box
-            ' always closes without checks.
-            If Me.DialogResult = Windows.Forms.DialogResult.OK Then
-
-                'Trim
-                Me.txtServerName.Text = Me.txtServerName.Text.Trim
-                Me.txtAccountName.Text = Me.txtAccountName.Text.Trim
-                Me.txtProxyAddress.Text = Me.txtProxyAddress.Text.Trim
-                Me.txtUserName.Text = Me.txtUserName.Text.Trim
-
-                ' Fields are checked in screen order; the first failure shows its message, focuses
-                ' that box and cancels the close so the dialog stays open.
-                If Me.txtServerName.Text.Length = 0 Then
-                    MessageBox.Show(Me, clsNLS.NLS.GetTranslation(190), "RallaLin", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                    Me.txtServerName.Focus()
-                    e.Cancel = True
-                    Exit Sub
-                End If
-
-                If Me.txtAccountName.Text.Length = 0 Then
-                    MessageBox.Show(Me, clsNLS.NLS.GetTranslation(286), "RallaLin", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                    Me.txtAccountName.Focus()
-                    e.Cancel = True
-                    Exit Sub
-                End If
-
-                If Me.chkUseProxy.Checked AndAlso Me.txtProxyAddress.Text.Length = 0 Then
-                    MessageBox.Show(Me, clsNLS.NLS.GetTranslation(79), "RallaLin", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                    Me.txtProxyAddress.Focus()
-                    e.Cancel = True
-                    Exit Sub
-                End If
-
-                ' Only the user name is required; an empty password is accepted, as in the login
-                ' dialog.
-                If Me.chkUseLoginUser.Checked AndAlso Me.txtUserName.Text.Length = 0 Then
-                    MessageBox.Show(Me, clsNLS.NLS.GetTranslation(157), "RallaLin", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                    Me.txtUserName.Focus()
-                    e.Cancel = True
-                    Exit Sub
-                End If
-
-            End If
-        Catch ex As Exception
-            clsGEH.ErrorHandler(ex, Me)
-        End Try
-    End Sub
-
-    Private Sub chkUse_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkUseProxy.CheckedChanged, chkUseLoginUser.CheckedChanged
-        Try
-            InitEnabled()
-        Catch ex As Exception
-            clsGEH.ErrorHandler(ex, Me)
-        End Try
-    End Sub
-
-    ''' <summary>
-    ''' Address and port follow the use-proxy box; user name and password follow the login box.
-    ''' </summary>
-    Private Sub InitEnabled()
-        Me.txtProxyAddress.Enabled = Me.chkUseProxy.Checked
-        Me.numProxyPort.Enabled = Me.chkUseProxy.Checked
-        Me.txtUserName.Enabled = Me.chkUseLoginUser.Checked
-        Me.txtPassword.Enabled = Me.chkUseLoginUser.Checked
-    End Sub
 
 End Class

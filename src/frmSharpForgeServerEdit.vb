@@ -1,137 +1,22 @@
 ''' <summary>
-''' Edit dialog for a SharpForge server: name and URL, stored login.
-''' The factory reads the properties after an OK close.
+''' Edit dialog for a SharpForge server: the BugTracker.NET form (name and URL, stored login)
+''' without the proxy box.
 ''' </summary>
 Public Class frmSharpForgeServerEdit
-
-    Private mobjServer As clsSharpForgeServer
-    Private mobjServerFactory As clsSharpForgeServerFactory
+    Inherits frmBugTrackerNetServerEdit
 
     Sub New(ByVal objServer As clsSharpForgeServer, ByVal objServerFactory As clsSharpForgeServerFactory)
 
-        mobjServer = objServer
-        mobjServerFactory = objServerFactory
+        MyBase.New(objServer, objServerFactory)
 
-        ' This call is required by the Windows Form Designer.
-        InitializeComponent()
+        Me.Text = "SharpForge"
 
-    End Sub
+        ' The login box takes the proxy box's place; the buttons are bottom-anchored and move up
+        ' with the smaller form.
+        Me.Controls.Remove(Me.grpProxy)
+        Me.grpLogin.Top = 70
+        Me.ClientSize = New System.Drawing.Size(366, 222)
 
-    Public ReadOnly Property ServerName() As String
-        Get
-            Return Me.txtServerName.Text
-        End Get
-    End Property
-
-    Public ReadOnly Property URL() As String
-        Get
-            Return Me.txtURL.Text
-        End Get
-    End Property
-
-    Public ReadOnly Property UseLoginUser() As Boolean
-        Get
-            Return Me.chkUseLoginUser.Checked
-        End Get
-    End Property
-
-    Public ReadOnly Property UserName() As String
-        Get
-            Return Me.txtUserName.Text
-        End Get
-    End Property
-
-    Public ReadOnly Property Password() As String
-        Get
-            Return Me.txtPassword.Text
-        End Get
-    End Property
-
-    Private Sub frmSharpForgeServerEdit_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Try
-
-            ' Nothing means a new server, whose name is prefilled with the factory's type name.
-            If IsNothing(mobjServer) = False Then
-
-                'Fill in the form with server details
-                Me.txtServerName.Text = mobjServer.ServerName
-                Me.txtURL.Text = mobjServer.URL
-                Me.chkUseLoginUser.Checked = mobjServer.UseLoginUser
-                Me.txtUserName.Text = mobjServer.UserName
-                Me.txtPassword.Text = mobjServer.Password
-
-            Else
-                Me.txtServerName.Text = mobjServerFactory.ServerTypeName
-
-            End If
-
-            InitEnabled()
-
-            'Translate
-            clsNLS.NLS.Translate(Me)
-
-        Catch ex As Exception
-            clsGEH.ErrorHandler(ex, Me)
-        End Try
-    End Sub
-
-    Private Sub frmSharpForgeServerEdit_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        Try
-
-            ' Validation runs only when the dialog closes with OK, so Cancel or the close box
-            ' always closes without checks.
-            If Me.DialogResult = Windows.Forms.DialogResult.OK Then
-
-                'Trim
-                Me.txtServerName.Text = Me.txtServerName.Text.Trim
-                Me.txtURL.Text = Me.txtURL.Text.Trim
-                Me.txtUserName.Text = Me.txtUserName.Text.Trim
-
-                ' Fields are checked in screen order; the first failure shows its message, focuses
-                ' that box and cancels the close so the dialog stays open.
-                If Me.txtServerName.Text.Length = 0 Then
-                    MessageBox.Show(Me, clsNLS.NLS.GetTranslation(190), "RallaLin", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                    Me.txtServerName.Focus()
-                    e.Cancel = True
-                    Exit Sub
-                End If
-
-                If Me.txtURL.Text.Length = 0 Then
-                    MessageBox.Show(Me, clsNLS.NLS.GetTranslation(191), "RallaLin", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                    Me.txtURL.Focus()
-                    e.Cancel = True
-                    Exit Sub
-                End If
-
-                ' Only the user name is required; an empty password is accepted, as in the login
-                ' dialog.
-                If Me.chkUseLoginUser.Checked AndAlso Me.txtUserName.Text.Length = 0 Then
-                    MessageBox.Show(Me, clsNLS.NLS.GetTranslation(157), "RallaLin", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                    Me.txtUserName.Focus()
-                    e.Cancel = True
-                    Exit Sub
-                End If
-
-            End If
-        Catch ex As Exception
-            clsGEH.ErrorHandler(ex, Me)
-        End Try
-    End Sub
-
-    Private Sub chkUse_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkUseLoginUser.CheckedChanged
-        Try
-            InitEnabled()
-        Catch ex As Exception
-            clsGEH.ErrorHandler(ex, Me)
-        End Try
-    End Sub
-
-    ''' <summary>
-    ''' User name and password follow the login box.
-    ''' </summary>
-    Private Sub InitEnabled()
-        Me.txtUserName.Enabled = Me.chkUseLoginUser.Checked
-        Me.txtPassword.Enabled = Me.chkUseLoginUser.Checked
     End Sub
 
 End Class

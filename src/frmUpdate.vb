@@ -28,6 +28,9 @@ Public Class frmUpdate
 
         If clsSettings.UpdateUseProxy Then
             mobjWebClient.Proxy = New System.Net.WebProxy(clsSettings.UpdateProxyAddress, clsSettings.UpdateProxyPort)
+            If clsSettings.UpdateUseProxyAuthentication Then
+                mobjWebClient.Proxy.Credentials = New NetworkCredential(clsSettings.UpdateProxyAuthenticationUser, clsSettings.UpdateProxyAuthenticationPassword)
+            End If
         End If
 
         InitView(enumViewState.None)

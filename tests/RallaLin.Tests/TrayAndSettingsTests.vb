@@ -24,12 +24,13 @@ Public Class TrayAndSettingsTests
 #Region "Helpers"
 
     ''' <summary>
-    ''' Saves default settings without the capture sound and the first-run prompt, changed by
-    ''' objChange, for the next frmStart to load.
+    ''' Saves default settings without the capture sound, the first-run prompt and the update
+    ''' check (StartTests has that), changed by objChange, for the next frmStart to load.
     ''' </summary>
     Private Shared Sub SaveTraySettings(Optional ByVal objChange As Action = Nothing)
         clsSettings.PlayScreenshotSound = False
         clsSettings.NoServerMessageAtStart = False
+        clsSettings.CheckForUpdates = False
         If objChange IsNot Nothing Then objChange()
         clsSettings.SaveSettings()
     End Sub
