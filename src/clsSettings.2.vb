@@ -51,8 +51,6 @@ Partial Public Class clsSettings
         mblnUpdateUseProxy = CBool(objSettings.GetSetting("Settings", "UpdateUseProxy", "False"))
         mstrUpdateProxyAddress = objSettings.GetSetting("Settings", "UpdateProxyAddress", "")
         mintUpdateProxyPort = CInt(objSettings.GetSetting("Settings", "UpdateProxyPort", "8080"))
-        ' The port box starts at 1, so a stored 0 would make the Settings dialog fail on load.
-        If mintUpdateProxyPort = 0 Then mintUpdateProxyPort = 8080
         mblnUpdateUseProxyAuthentication = CBool(objSettings.GetSetting("Settings", "UpdateUseProxyAuthentication", "False"))
         mstrUpdateProxyAuthenticationUser = objSettings.GetSetting("Settings", "UpdateProxyAuthenticationUser", "")
         mstrUpdateProxyAuthenticationPassword = clsHelper.Decrypt(objSettings.GetSetting("Settings", "UpdateProxyAuthenticationPassword", ""))
