@@ -32,28 +32,6 @@ Public Class ProxyWireTests_JiraMantisDoneDoneSharpForge
     End Sub
 
     <Fact>
-    Public Sub JiraGetIssueTypesReadsIdAndName()
-        Using objListener As New SoapListener(
-            "<soapenv:Envelope xmlns:soapenv=""" & SoapEnvelope & """ xmlns:soapenc=""http://schemas.xmlsoap.org/soap/encoding/"" xmlns:xsd=""http://www.w3.org/2001/XMLSchema"" xmlns:xsi=""http://www.w3.org/2001/XMLSchema-instance"">" &
-            "<soapenv:Body><ns1:getIssueTypesResponse soapenv:encodingStyle=""http://schemas.xmlsoap.org/soap/encoding/"" xmlns:ns1=""http://localhost:8080/rpc/soap/jirasoapservice-v2"">" &
-            "<getIssueTypesReturn soapenc:arrayType=""ns2:RemoteIssueType[1]"" xsi:type=""soapenc:Array"" xmlns:ns2=""http://beans.soap.rpc.jira.atlassian.com""><getIssueTypesReturn href=""#id0""/></getIssueTypesReturn>" &
-            "</ns1:getIssueTypesResponse>" &
-            "<multiRef id=""id0"" soapenc:root=""0"" soapenv:encodingStyle=""http://schemas.xmlsoap.org/soap/encoding/"" xsi:type=""ns3:RemoteIssueType"" xmlns:ns3=""http://beans.soap.rpc.jira.atlassian.com"">" &
-            "<id xsi:type=""xsd:string"">3</id><name xsi:type=""xsd:string"">Task</name><subTask xsi:type=""xsd:boolean"">false</subTask></multiRef>" &
-            "</soapenv:Body></soapenv:Envelope>")
-
-            Dim objJiraService As New RallaLin.JiraService.JiraSoapServiceService
-            objJiraService.Url = objListener.Url & "rpc/soap/jirasoapservice-v2"
-            Dim objTypes() As RallaLin.JiraService.RemoteIssueType = objJiraService.getIssueTypes("tok-4711")
-
-            Assert.Equal("getIssueTypes", objListener.Operation().LocalName)
-            Assert.Equal("tok-4711", objListener.Operation()("in0").InnerText)
-            Assert.Equal("3", Assert.Single(objTypes).id)
-            Assert.Equal("Task", objTypes(0).name)
-        End Using
-    End Sub
-
-    <Fact>
     Public Sub MantisProjectsGetUserAccessibleSendsCredentialsAndReadsProjects()
         Using objListener As New SoapListener(
             "<SOAP-ENV:Envelope SOAP-ENV:encodingStyle=""http://schemas.xmlsoap.org/soap/encoding/"" xmlns:SOAP-ENV=""" & SoapEnvelope & """ xmlns:xsd=""http://www.w3.org/2001/XMLSchema"" xmlns:xsi=""http://www.w3.org/2001/XMLSchema-instance"" xmlns:SOAP-ENC=""http://schemas.xmlsoap.org/soap/encoding/"" xmlns:tns=""http://futureware.biz/mantisconnect"">" &

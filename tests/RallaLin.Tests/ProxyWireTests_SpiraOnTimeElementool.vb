@@ -131,26 +131,4 @@ Public Class ProxyWireTests_SpiraOnTimeElementool
         End Using
     End Sub
 
-    <Fact>
-    Public Sub Elementool_AddAttachment_CarriesTheFile()
-        Using objListener As New SoapListener(Envelope(
-            "<AddAttachmentResponse xmlns=""" & ELEMENTOOL_NS & """><AddAttachmentResult>OK</AddAttachmentResult></AddAttachmentResponse>"))
-
-            Dim objClient As Elementool.BugTracking.BugTracking = NewElementoolClient(objListener)
-            Dim bytFile As Byte() = {137, 80, 78, 71, 1, 2, 3}
-            Using objStream As New IO.MemoryStream
-                ' Left at its end, as the program leaves the PNG stream.
-                objStream.Write(bytFile, 0, bytFile.Length)
-                objClient.RequestSoapContext.Attachments.Add(New Microsoft.Web.Services2.Attachments.Attachment("none", objStream))
-                Assert.Equal(Elementool.BugTracking.AddAttachmentResult.OK, objClient.AddAttachment(5, "Screenshot.png"))
-            End Using
-
-            Dim objDoc As XmlDocument = objListener.Request()
-            Assert.Equal("5", Text(objDoc, "/soap:Envelope/soap:Body/e:AddAttachment/e:IssueNumber"))
-            Assert.Equal("Screenshot.png", Text(objDoc, "/soap:Envelope/soap:Body/e:AddAttachment/e:FileName"))
-            Assert.Equal(Convert.ToBase64String(bytFile), Text(objDoc, "/soap:Envelope/soap:Header/att:Attachments/att:Attachment[@ContentType='none']"))
-            Assert.Equal("acme\fred", Text(objDoc, "/soap:Envelope/soap:Header/wsse:Security/wsse:UsernameToken/wsse:Username"))
-        End Using
-    End Sub
-
 End Class

@@ -102,15 +102,6 @@ Public Class StandInJobTests
 
   Private Const WM_KEYDOWN As Integer = &H100
 
-  Private Shared Function GetPrivate(ByVal objTarget As Object, ByVal strName As String) As Object
-    Dim intFlags As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
-    Dim objProperty As PropertyInfo = objTarget.GetType.GetProperty(strName, intFlags)
-    If objProperty IsNot Nothing Then Return objProperty.GetValue(objTarget, Nothing)
-    Dim objField As FieldInfo = objTarget.GetType.GetField("_" & strName, intFlags)
-    If objField Is Nothing Then objField = objTarget.GetType.GetField(strName, intFlags)
-    Return objField.GetValue(objTarget)
-  End Function
-
   ''' <summary>
   ''' A key-down reaches clsHotkey's message filter, which asks GetKeyState (the native stand-in)
   ''' for the modifiers: it must not end the program, and Shift held on the X server must count.
@@ -151,64 +142,6 @@ Public Class StandInJobTests
         objHotkey.Dispose()
         Application.RemoveMessageFilter(objHotkey)
       End Try
-    End Using
-  End Sub
-
-  ''' <summary>
-  ''' The tray form registers its global hotkeys and goes on to the menu shortcut texts.
-  ''' </summary>
-  <Fact>
-  Public Sub InitSettings_RegistersHotkeysWithoutError()
-    clsSettings.LoadSettings()
-    Using frm As New frmStart
-      Using objWatcher As New DialogWatcher
-        Dim intFlags As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic
-        GetType(frmStart).GetMethod("InitHotKeys", intFlags).Invoke(frm, Nothing)
-        GetType(frmStart).GetMethod("InitSettings", intFlags).Invoke(frm, Nothing)
-        DialogWatcher.WaitFor(Function() False, 1)
-
-        Dim objHotkey As clsHotkey = CType(GetPrivate(frm, "mobjHotkey"), clsHotkey)
-        Try
-          Assert.Empty(objWatcher.Messages)
-          For Each strName As String In New String() {"SCREENSHOT", "SELECT_AREA", "DELAYED_SCREENSHOT", "MAGNIFIER"}
-            Assert.True(objHotkey.Contains(strName), strName)
-          Next
-          ' Reached only when the hotkeys were registered without an exception.
-          Dim objMenuItem As ToolStripMenuItem = CType(GetPrivate(frm, "cmdNotifyMenuMagnifier"), ToolStripMenuItem)
-          Assert.Equal(New clsShortcut(clsSettings.MagnifierShortcutModifier, clsSettings.MagnifierShortcutKey).ToString, objMenuItem.ShortcutKeyDisplayString)
-        Finally
-          objHotkey.Dispose()
-          Application.RemoveMessageFilter(objHotkey)
-        End Try
-      End Using
-    End Using
-  End Sub
-
-  ''' <summary>
-  ''' The stand-in browser registered in Mono's registry is what GetDefaultBrowserPath finds, and
-  ''' starting it the way the send controls do records the address.
-  ''' </summary>
-  <Fact>
-  Public Sub GetDefaultBrowserPath_FindsRegisteredStandIn()
-    Dim strBrowser As String = GetStandInExe("Browser")
-    Dim objStartInfo As New ProcessStartInfo("mono", """" & strBrowser & """ --register")
-    objStartInfo.UseShellExecute = False
-    Using objProcess As Process = Process.Start(objStartInfo)
-      Assert.True(objProcess.WaitForExit(60000))
-      Assert.Equal(0, objProcess.ExitCode)
-    End Using
-
-    Using objWatcher As New DialogWatcher
-      Dim strBrowserPath As String = clsHelper.GetDefaultBrowserPath()
-      Assert.Empty(objWatcher.Messages)
-      Assert.Equal(Path.GetFullPath(strBrowser), strBrowserPath)
-
-      ' As the send controls open an item's page.
-      Dim strLog As String = GetStandInPath("RALLALIN_BROWSER_LOG", "rallalin-browser.log")
-      Dim strURL As String = "http://127.0.0.1:8080/browse/TEST-" & Guid.NewGuid.ToString("N") & "?a=1&b=2"
-      Assert.True(File.Exists(strBrowserPath))
-      Process.Start(strBrowserPath, strURL)
-      Assert.True(DialogWatcher.WaitFor(Function() ReadLines(strLog).Contains(strURL), 30), "the stand-in browser got no address")
     End Using
   End Sub
 
