@@ -17,6 +17,8 @@ export RALLALIN_SKYPE_LOG="$run/skype.log"
 export RALLALIN_OUTBOX="$run/outbox"
 export BROWSER="$root/stubs/Browser/browser.sh"
 stubs/printer/setup.sh
+# Mono's file dialogs open on the desktop folder and complain when a fresh machine has none.
+mkdir -p "$HOME/Desktop"
 
 mono stubs/ReplacementServer/bin/Debug/ReplacementServer.exe --register-update-url --port "$RALLALIN_SERVER_PORT"
 mono stubs/Browser/bin/Debug/Browser.exe --register
