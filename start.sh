@@ -1,7 +1,7 @@
 #!/usr/bin/env bash
 # Builds everything, starts the local replacement server (stand-in for the trackers and the update
-# feed), registers the stand-in browser and starts RallaLin under Mono; under Xvfb when no display is
-# set. Extra arguments are passed to the program.
+# feed), registers the stand-in browser and starts RallaLin under Mono; under Xvfb, with a window
+# manager and a system tray, when no display is set. Extra arguments are passed to the program.
 set -euo pipefail
 cd "$(dirname "$0")"
 root=$(pwd)
@@ -14,6 +14,7 @@ export MONO_IOMAP=all
 export RALLALIN_SERVER_PORT=${RALLALIN_SERVER_PORT:-8765}
 export RALLALIN_BROWSER_LOG="$run/browser.log"
 export RALLALIN_SKYPE_LOG="$run/skype.log"
+export RALLALIN_SETUP_LOG="$run/setup.log"
 export RALLALIN_OUTBOX="$run/outbox"
 export BROWSER="$root/stubs/Browser/browser.sh"
 stubs/printer/setup.sh
@@ -30,5 +31,7 @@ trap 'kill $server 2>/dev/null || true' EXIT
 if [ -n "${DISPLAY:-}" ]; then
     mono src/bin/Debug/RallaLin.exe "$@"
 else
-    xvfb-run -a -s "-screen 0 1280x1024x24" mono src/bin/Debug/RallaLin.exe "$@"
+    # A bare Xvfb has no window manager (no window is ever activated, so the editor's keys never
+    # act) and no system tray (no tray icon): openbox and trayer are started in it first.
+    xvfb-run -a -s "-screen 0 1280x1024x24" bash -c 'echo "DISPLAY=$DISPLAY XAUTHORITY=$XAUTHORITY"; openbox & trayer --edge top --align right --widthtype request --height 24 & exec mono src/bin/Debug/RallaLin.exe "$@"' start.sh "$@"
 fi

@@ -92,6 +92,9 @@ Public Class frmPropertiesBase
             ' Starting at opacity 0 avoids a flash at full opacity; clearing mblnHide makes the
             ' timer fade in.
             Me.Opacity = 0
+            ' Counts as active as on Windows, where Show activates at once; under Mono the
+            ' Activated event comes later or never, and the first tick would hide the window.
+            mblnWindowActive = True
             MyBase.Show()
             tmrOpacityTimer.Start()
         Catch ex As Exception

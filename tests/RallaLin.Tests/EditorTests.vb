@@ -173,6 +173,8 @@ Public Class EditorTests
                 clsSettings.TextDefaultColor = Color.Blue
                 Draw(frm, enumEditMode.Text, 60, 45, 60, 45)
                 Dim frmText As frmPropertiesText = Application.OpenForms.OfType(Of frmPropertiesText)().Single()
+                DialogWatcher.WaitFor(Function() False, 1)
+                Assert.True(frmText.Visible)
                 frmText.txtText.Text = "Hello"
                 Application.DoEvents()
                 Dim blnBlue As Boolean
@@ -269,6 +271,34 @@ Public Class EditorTests
                 Press(frm.cmdDeleteAll)
                 Assert.Equal(0, frm.uctlCanvas.ElementCount)
                 Assert.False(frm.cmdDeleteSelected.Enabled)
+                Assert.Empty(objWatcher.Messages)
+            End Using
+        Finally
+            CloseEditor(frm)
+        End Try
+    End Sub
+
+    ''' <summary>JOB 12: a right click opens the element's properties window, which stays open while its fade timer ticks; a width picked there reaches the element.</summary>
+    <Fact>
+    Public Sub PropertiesWindowStaysOpenAndChangesTheElement()
+        Dim frm As frmMain = OpenEditor()
+        Try
+            Using objWatcher As New DialogWatcher()
+                Draw(frm, enumEditMode.Rectangle, 60, 20, 100, 60)
+                frm.InitEditMode(enumEditMode.None)
+                Mouse(frm.uctlCanvas, "OnMouseDown", MouseButtons.Right, 61, 40)
+                Mouse(frm.uctlCanvas, "OnMouseUp", MouseButtons.Right, 61, 40)
+                Dim frmShape As frmPropertiesShape = Application.OpenForms.OfType(Of frmPropertiesShape)().Single()
+                DialogWatcher.WaitFor(Function() False, 1)
+                Assert.True(frmShape.Visible)
+                Assert.True(IsWhite(Pixel(frm, 68, 40)))
+
+                ' The drop-down opens from the button's arrow; the widest line is picked
+                Mouse(frmShape.cmdLineWidth, "OnMouseDown", MouseButtons.Left, 30, 10)
+                Dim frmLines As frmLineDropDownWindow = Application.OpenForms.OfType(Of frmLineDropDownWindow)().Single(Function(f) f.Visible)
+                Press(frmLines.Controls.OfType(Of uctlLineButton)().Single(Function(b) b.LineWidth = 12))
+                Assert.Equal(12, frmShape.cmdLineWidth.LineWidth)
+                Assert.True(IsRed(Pixel(frm, 68, 40)))
                 Assert.Empty(objWatcher.Messages)
             End Using
         Finally
