@@ -15,6 +15,7 @@ export RALLALIN_SERVER_URL="http://127.0.0.1:$RALLALIN_SERVER_PORT"
 export RALLALIN_SERVER_FILES="$run/files"
 export RALLALIN_BROWSER_LOG="$run/browser.log"
 export RALLALIN_SKYPE_LOG="$run/skype.log"
+export RALLALIN_SETUP_LOG="$run/setup.log"
 export RALLALIN_OUTBOX="$run/outbox"
 export BROWSER="$root/stubs/Browser/browser.sh"
 stubs/printer/setup.sh

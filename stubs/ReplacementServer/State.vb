@@ -58,7 +58,7 @@ Public Module basState
     Public ElementoolAccount As String = ""
     Public ElementoolMaxAttachmentSize As Integer = 2097152
     Public UpdateVersion As String = "2.1.0.0"
-    Public UpdateFileName As String = "RallaLin-Update.txt"
+    Public UpdateFileName As String = "RallaLin-Setup.exe"
 
     Public FilesFolder As String
 

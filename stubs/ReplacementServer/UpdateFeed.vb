@@ -1,8 +1,8 @@
 ' Part of the replacement server (a stand-in for the update feed, not the real one). GET /update
 ' (the program appends "?version=...&clientid=...") answers the feed clsUpdate reads:
 ' <update><version value=".."/><url value=".."/><filename value=".."/></update>, with the version
-' and file name from the data file and the URL pointing at /update/<file name> here, which serves a
-' small text file in place of an installer.
+' and file name from the data file and the URL pointing at /update/<file name> here, which serves
+' the stand-in installer (stubs/Setup), copied beside this server by its build.
 
 Public Module basUpdateFeed
 
@@ -17,7 +17,8 @@ Public Module basUpdateFeed
         Dim strFileName As String = Uri.UnescapeDataString(objRequest.Path.Substring(objRequest.Path.LastIndexOf("/"c) + 1))
         If strFileName <> basState.UpdateFileName Then Return New clsResponse(404, "text/plain", "not found: " & strFileName)
         basState.Journal("Update", "download", basState.UpdateVersion, strFileName)
-        Return New clsResponse(200, "application/octet-stream", "Update " & basState.UpdateVersion & " (a stand-in file served by the replacement server, not an installer)." & vbLf)
+        Return New clsResponse With {.ContentType = "application/octet-stream",
+            .Body = File.ReadAllBytes(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Setup.exe"))}
     End Function
 
 End Module

@@ -37,10 +37,11 @@ Public Class StartTests
             frm.Show()
             Assert.True(frm.cmdUpdate.Visible)
             frm.cmdUpdate.PerformClick()
-            ' Under Mono a downloaded file without the execute bit can't be started, so the
-            ' installer start ends in the error dialog; the download itself must be complete.
-            Assert.True(DialogWatcher.WaitFor(Function() File.Exists(strTarget) AndAlso Not frm.barProgress.Visible, 20))
+            ' The downloaded installer (the stand-in Setup) is started and records its start
+            Dim strSetupLog As String = Environment.GetEnvironmentVariable("RALLALIN_SETUP_LOG")
+            Assert.True(DialogWatcher.WaitFor(Function() File.Exists(strSetupLog) AndAlso File.ReadAllText(strSetupLog).Contains(strTarget & ControlChars.Tab), 20))
             Assert.Equal(New FileInfo(strTarget).Length, New Net.WebClient().DownloadData(objState.URL).Length)
+            Assert.Empty(objWatcher.Messages)
         End Using
     End Sub
 
