@@ -32,6 +32,8 @@ if [ -n "${DISPLAY:-}" ]; then
     mono src/bin/Debug/RallaLin.exe "$@"
 else
     # A bare Xvfb has no window manager (no window is ever activated, so the editor's keys never
-    # act) and no system tray (no tray icon): openbox and trayer are started in it first.
-    xvfb-run -a -s "-screen 0 1280x1024x24" bash -c 'echo "DISPLAY=$DISPLAY XAUTHORITY=$XAUTHORITY"; openbox & trayer --edge top --align right --widthtype request --height 24 & exec mono src/bin/Debug/RallaLin.exe "$@"' start.sh "$@"
+    # act) and no system tray (no tray icon): openbox and trayer are started in it first. Openbox
+    # gets Debian's configuration without its key bindings, which take PrintScreen for themselves.
+    sed '/<keyboard>/,/<\/keyboard>/c\<keyboard/>' /etc/xdg/openbox/rc.xml > "$run/openbox-rc.xml"
+    xvfb-run -a -s "-screen 0 1280x1024x24" bash -c 'echo "DISPLAY=$DISPLAY XAUTHORITY=$XAUTHORITY"; openbox --config-file "$PWD/.run/openbox-rc.xml" & trayer --edge top --align right --widthtype request --height 24 & exec mono src/bin/Debug/RallaLin.exe "$@"' start.sh "$@"
 fi

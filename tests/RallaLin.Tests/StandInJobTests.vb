@@ -61,6 +61,8 @@ Public Class clsXKeyboard : Implements IDisposable
 
   Public Const XK_Shift_L As Integer = &HFFE1
   Public Const XK_Control_L As Integer = &HFFE3
+  Public Const XK_Alt_L As Integer = &HFFE9
+  Public Const XK_Print As Integer = &HFF61
 
   <DllImport("libX11.so.6")> _
   Private Shared Function XOpenDisplay(ByVal strName As IntPtr) As IntPtr
@@ -73,6 +75,12 @@ Public Class clsXKeyboard : Implements IDisposable
   End Function
   <DllImport("libX11.so.6")> _
   Private Shared Function XSync(ByVal objDisplay As IntPtr, ByVal intDiscard As Integer) As Integer
+  End Function
+  <DllImport("libX11.so.6")> _
+  Private Shared Function XDefaultRootWindow(ByVal objDisplay As IntPtr) As IntPtr
+  End Function
+  <DllImport("libX11.so.6")> _
+  Private Shared Function XSetInputFocus(ByVal objDisplay As IntPtr, ByVal objWindow As IntPtr, ByVal intRevertTo As Integer, ByVal lngTime As IntPtr) As Integer
   End Function
   <DllImport("libXtst.so.6")> _
   Private Shared Function XTestFakeKeyEvent(ByVal objDisplay As IntPtr, ByVal intKeyCode As UInteger, ByVal intIsPress As Integer, ByVal lngDelay As UIntPtr) As Integer
@@ -88,6 +96,18 @@ Public Class clsXKeyboard : Implements IDisposable
   Public Sub SetKey(ByVal intKeySym As Integer, ByVal blnDown As Boolean)
     Dim intKeyCode As Byte = XKeysymToKeycode(mobjDisplay, New UIntPtr(CUInt(intKeySym)))
     XTestFakeKeyEvent(mobjDisplay, intKeyCode, If(blnDown, 1, 0), UIntPtr.Zero)
+    XSync(mobjDisplay, 0)
+  End Sub
+
+  ''' <summary>Presses and lets go of the key.</summary>
+  Public Sub Press(ByVal intKeySym As Integer)
+    SetKey(intKeySym, True)
+    SetKey(intKeySym, False)
+  End Sub
+
+  ''' <summary>Gives the keyboard to the root window, so no window of the program has it.</summary>
+  Public Sub FocusNoWindow()
+    XSetInputFocus(mobjDisplay, XDefaultRootWindow(mobjDisplay), 1, IntPtr.Zero)
     XSync(mobjDisplay, 0)
   End Sub
 
@@ -116,8 +136,6 @@ Public Class StandInJobTests
 
         Assert.True(objHotkey.AddHotKey("TEST_SHIFT_F5", Keys.F5, enumModifiers.Shift, False))
         Assert.True(objHotkey.AddHotKey("TEST_F6", Keys.F6, enumModifiers.None, False))
-        ' A global hotkey goes through GlobalAddAtom and RegisterHotKey.
-        Assert.True(objHotkey.AddHotKey("TEST_GLOBAL", Keys.F9, enumModifiers.Control Or enumModifiers.Alt, True))
 
         Dim objF5 As Message = Message.Create(frmOwner.Handle, WM_KEYDOWN, New IntPtr(CInt(Keys.F5)), IntPtr.Zero)
         Dim objF6 As Message = Message.Create(frmOwner.Handle, WM_KEYDOWN, New IntPtr(CInt(Keys.F6)), IntPtr.Zero)
@@ -136,8 +154,6 @@ Public Class StandInJobTests
         End Using
         ' With Shift held, Shift+F5 fires and plain F6 no longer matches.
         Assert.Equal(New String() {"TEST_SHIFT_F5"}, objPressed.ToArray)
-
-        Assert.True(objHotkey.RemoveHotKey("TEST_GLOBAL"))
       Finally
         objHotkey.Dispose()
         Application.RemoveMessageFilter(objHotkey)

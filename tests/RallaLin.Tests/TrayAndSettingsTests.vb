@@ -82,6 +82,67 @@ Public Class TrayAndSettingsTests
                  End Sub)
     End Sub
 
+    ''' <summary>
+    ''' The capture key is global: pressed on the X server while no window of the program has the
+    ''' keyboard, it opens the editor with a screen image. Once changed in Settings, the new key
+    ''' captures and the old one no longer does.
+    ''' </summary>
+    <Fact>
+    Public Sub GlobalCaptureKeyOpensEditorAndMovesWhenChangedInSettings()
+        SaveTraySettings()
+        WithTray(Sub(frm, objWatcher)
+                     Dim frmEditor As frmMain = Owned(Of frmMain)(frm, "mfrmMain")
+                     Using objKeyboard As New clsXKeyboard
+                         objKeyboard.FocusNoWindow()
+                         objKeyboard.Press(clsXKeyboard.XK_Print)
+                         Assert.True(DialogWatcher.WaitFor(Function() frmEditor.Visible, 10))
+                         Assert.Equal(Screen.PrimaryScreen.Bounds.Size, ScreenSourceSize(frmEditor))
+
+                         frmEditor.FormHide()
+                         frm.cmdNotifyMenuSettings.PerformClick()
+                         objKeyboard.FocusNoWindow()
+                         objKeyboard.Press(clsXKeyboard.XK_Print)
+                         Assert.False(DialogWatcher.WaitFor(Function() frmEditor.Visible, 3))
+                         objKeyboard.SetKey(clsXKeyboard.XK_Alt_L, True)
+                         objKeyboard.Press(clsXKeyboard.XK_Print)
+                         objKeyboard.SetKey(clsXKeyboard.XK_Alt_L, False)
+                         Assert.True(DialogWatcher.WaitFor(Function() frmEditor.Visible, 10))
+                     End Using
+                 End Sub,
+                 Function(objForm)
+                     Dim frmDialog As frmSettings = DirectCast(objForm, frmSettings)
+                     frmDialog.BeginInvoke(New MethodInvoker(Sub()
+                                                                 frmDialog.uctlScreenshotShortcut.Shortcut = New clsShortcut(enumModifiers.Alt, Keys.PrintScreen)
+                                                                 frmDialog.cmdSave.PerformClick()
+                                                             End Sub))
+                     Return True
+                 End Function)
+    End Sub
+
+    ''' <summary>
+    ''' Capture Screen also offers the topmost titled window (not the editor) as "Active window",
+    ''' with that window's size and image.
+    ''' </summary>
+    <Fact>
+    Public Sub CaptureScreenOffersTopmostWindowAsActiveWindow()
+        SaveTraySettings()
+        WithTray(Sub(frm, objWatcher)
+                     Using frmOther As New Form With {.Text = "Other window", .BackColor = Color.Lime, .StartPosition = FormStartPosition.Manual, .Location = New Point(200, 150), .ClientSize = New Size(240, 160)}
+                         frmOther.Show()
+                         DialogWatcher.WaitFor(Function() False, 1)
+                         frm.cmdNotifyMenuScreenshot.PerformClick()
+                         Dim frmEditor As frmMain = Owned(Of frmMain)(frm, "mfrmMain")
+                         Assert.True(DialogWatcher.WaitFor(Function() frmEditor.Visible, 10))
+                         frmEditor.pnlScreenshotButtons.Controls.OfType(Of RadioButton)().Single(Function(opt) opt.Text = clsNLS.NLS.GetTranslation(3)).PerformClick()
+                         Using objImage As Bitmap = DirectCast(frmEditor.uctlCanvas.GetImage(), Bitmap)
+                             ' Without a window manager (as under test.sh) the window has no frame.
+                             Assert.Equal(frmOther.ClientSize, objImage.Size)
+                             Assert.Equal(Color.Lime.ToArgb, objImage.GetPixel(objImage.Width \ 2, objImage.Height \ 2).ToArgb)
+                         End Using
+                     End Using
+                 End Sub)
+    End Sub
+
     <Fact>
     Public Sub AreaDragGivesThatAreaAndEscCancels()
         SaveTraySettings()
