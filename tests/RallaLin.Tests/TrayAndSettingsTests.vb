@@ -62,11 +62,16 @@ Public Class TrayAndSettingsTests
         Return New MouseEventArgs(MouseButtons.Left, 1, intX, intY, 0)
     End Function
 
-    ''' <summary>Picks the editor's full-screen source button, as a user would, and returns the canvas image size.</summary>
+    ''' <summary>Picks the editor's first source button whose text starts with that text (clsNLS ID), as a user would, and returns the canvas image.</summary>
+    Private Shared Function SourceImage(ByVal frmEditor As frmMain, ByVal intTextID As Integer) As Bitmap
+        Dim optSource As RadioButton = frmEditor.pnlScreenshotButtons.Controls.OfType(Of RadioButton)().First(Function(opt) DirectCast(opt.Tag, clsScreenshotButton).Text.StartsWith(clsNLS.NLS.GetTranslation(intTextID)))
+        optSource.PerformClick()
+        Return DirectCast(frmEditor.uctlCanvas.GetImage(), Bitmap)
+    End Function
+
+    ''' <summary>Picks the editor's full-screen source button and returns the canvas image size.</summary>
     Private Shared Function ScreenSourceSize(ByVal frmEditor As frmMain) As Size
-        Dim optScreen As RadioButton = frmEditor.pnlScreenshotButtons.Controls.OfType(Of RadioButton)().First(Function(opt) DirectCast(opt.Tag, clsScreenshotButton).Text.StartsWith(clsNLS.NLS.GetTranslation(2)))
-        optScreen.PerformClick()
-        Return frmEditor.uctlCanvas.GetImage().Size
+        Return SourceImage(frmEditor, 2).Size
     End Function
 
 #End Region
@@ -133,8 +138,7 @@ Public Class TrayAndSettingsTests
                          frm.cmdNotifyMenuScreenshot.PerformClick()
                          Dim frmEditor As frmMain = Owned(Of frmMain)(frm, "mfrmMain")
                          Assert.True(DialogWatcher.WaitFor(Function() frmEditor.Visible, 10))
-                         frmEditor.pnlScreenshotButtons.Controls.OfType(Of RadioButton)().Single(Function(opt) opt.Text = clsNLS.NLS.GetTranslation(3)).PerformClick()
-                         Using objImage As Bitmap = DirectCast(frmEditor.uctlCanvas.GetImage(), Bitmap)
+                         Using objImage As Bitmap = SourceImage(frmEditor, 3)
                              ' Without a window manager (as under test.sh) the window has no frame.
                              Assert.Equal(frmOther.ClientSize, objImage.Size)
                              Assert.Equal(Color.Lime.ToArgb, objImage.GetPixel(objImage.Width \ 2, objImage.Height \ 2).ToArgb)
