@@ -228,7 +228,12 @@ Namespace JiraService
             If (Me.addAttachmentsToIssueOperationCompleted Is Nothing) Then
                 Me.addAttachmentsToIssueOperationCompleted = AddressOf Me.OnaddAttachmentsToIssueOperationCompleted
             End If
-            Me.InvokeAsync("addAttachmentsToIssue", New Object() {in0, in1, in2, in3}, Me.addAttachmentsToIssueOperationCompleted, userState)
+            Dim data() As Byte = Nothing
+            If (Not (in3) Is Nothing) Then
+                data = New Byte(in3.Length - 1) {}
+                System.Buffer.BlockCopy(in3, 0, data, 0, in3.Length)
+            End If
+            Me.InvokeAsync("addAttachmentsToIssue", New Object() {in0, in1, in2, data}, Me.addAttachmentsToIssueOperationCompleted, userState)
         End Sub
         
         Private Sub OnaddAttachmentsToIssueOperationCompleted(ByVal arg As Object)
