@@ -134,8 +134,8 @@ Public Class clsArrow
                 objPen = New Pen(Me.Color, Me.LineWidth)
 
                 Try
-                    objPen.StartCap = Drawing2D.LineCap.ArrowAnchor
-                    objPen.EndCap = Drawing2D.LineCap.Round
+                    objPen.StartCap = Drawing2D.LineCap.Round
+                    objPen.EndCap = Drawing2D.LineCap.ArrowAnchor
 
                     objPath.AddLine(Me.Location.X, Me.Location.Y, Me.Location.X + Me.Size.Width, Me.Location.Y + Me.Size.Height)
 
