@@ -22,7 +22,18 @@ Public Class clsElementCollection
             Return CType(List(intIndex), clsElement)
         End Get
         Set(ByVal Value As clsElement)
+            Dim objOld As clsElement = CType(List(intIndex), clsElement)
             List(intIndex) = Value
+            If objOld IsNot Nothing Then
+                RemoveHandler objOld.InvalidateCanvas, AddressOf OnInvalidateCanvas
+                RemoveHandler objOld.SelectedChanged, AddressOf ElementSelectedChanged
+                RemoveHandler objOld.InitCanvasSize, AddressOf OnInitCanvasSize
+            End If
+            If Value IsNot Nothing Then
+                AddHandler Value.InvalidateCanvas, AddressOf OnInvalidateCanvas
+                AddHandler Value.SelectedChanged, AddressOf ElementSelectedChanged
+                AddHandler Value.InitCanvasSize, AddressOf OnInitCanvasSize
+            End If
         End Set
     End Property
 #End Region
@@ -30,8 +41,7 @@ Public Class clsElementCollection
 #Region "Methods"
     Public Sub Add(ByVal objElement As clsElement)
         List.Add(objElement)
-        ' Handlers are attached only here and in Insert. An element placed through the Item setter
-        ' gets none, and its events are not forwarded.
+        ' Handlers are attached here, in Insert and in the Item setter.
         AddHandler objElement.InvalidateCanvas, AddressOf OnInvalidateCanvas
         AddHandler objElement.SelectedChanged, AddressOf ElementSelectedChanged
         AddHandler objElement.InitCanvasSize, AddressOf OnInitCanvasSize
