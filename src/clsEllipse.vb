@@ -193,6 +193,9 @@ Public Class clsEllipse
             End If
         End If
 
+        objGraphPath.Dispose()
+        objInGraphPath.Dispose()
+
     End Sub
 
     ''' <summary>
