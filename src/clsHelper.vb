@@ -69,7 +69,7 @@ Public Class clsHelper
 
   Public Shared Function GetShortVersionString(ByVal objVersion As Version) As String
     Dim strVersion As String = objVersion.Major
-    If objVersion.Minor > 0 Then strVersion &= "." & objVersion.Minor
+    If objVersion.Minor > 0 OrElse objVersion.Build > 0 OrElse objVersion.Revision > 0 Then strVersion &= "." & objVersion.Minor
     If objVersion.Build > 0 Then strVersion &= "." & objVersion.Build
     If objVersion.Revision > 0 Then strVersion &= "." & objVersion.Revision
     Return strVersion
@@ -87,8 +87,10 @@ Public Class clsHelper
         Dim strBrowserClass As String = objRegKey.GetValue("Progid", "")
         objRegKey.Close()
         objRegKey = Microsoft.Win32.Registry.ClassesRoot.OpenSubKey(strBrowserClass & "\shell\open\command")
-        strBrowserPath = objRegKey.GetValue("", "")
-        objRegKey.Close()
+        If Not IsNothing(objRegKey) Then
+          strBrowserPath = objRegKey.GetValue("", "")
+          objRegKey.Close()
+        End If
       End If
       If strBrowserPath.Length = 0 Then strBrowserPath = Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("http\shell\open\command").GetValue("", "")
       If strBrowserPath.Length > 0 Then
@@ -132,9 +134,8 @@ Public Class clsHelper
 
   Public Shared Function Base64ToImage(ByVal strBase64 As String) As Image
     Dim bytImage As Byte() = System.Convert.FromBase64String(strBase64)
-    Using objStream As New System.IO.MemoryStream(bytImage)
-      Return Image.FromStream(objStream)
-    End Using
+    Dim objStream As New System.IO.MemoryStream(bytImage)
+    Return Image.FromStream(objStream)
   End Function
 
   Public Shared Function Decrypt(ByVal strText As String) As String
