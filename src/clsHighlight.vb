@@ -169,7 +169,7 @@ Public Class clsHighlight
     Public Overrides Function Clone() As clsElement
 
         ' Only size, location and colour are copied. Selection state is not.
-        Dim objHighlight As clsHighlight = New clsHighlight
+        Dim objHighlight As clsHighlight = CType(Activator.CreateInstance(Me.GetType()), clsHighlight)
         objHighlight.Size = Size
         objHighlight.Location = Location
         objHighlight.Color = Color
