@@ -172,7 +172,10 @@ Public Class clsHotkey : Implements Windows.Forms.IMessageFilter, IDisposable
     Dim intAtomID As Integer = 0
     If blnGlobal Then
       intAtomID = GlobalAddAtom(strName)
-      RegisterHotKey(mobjOwner.Handle, intAtomID, CType(intModifiers, Integer), CType(intKey, Integer))
+      If RegisterHotKey(mobjOwner.Handle, intAtomID, CType(intModifiers, Integer), CType(intKey, Integer)) = 0 Then
+        GlobalDeleteAtom(intAtomID)
+        Return False
+      End If
     End If
     mobjHotKeys.Add(strName, intKey, intModifiers, intAtomID, blnGlobal)
     Return True
@@ -220,7 +223,9 @@ Public Class clsHotkey : Implements Windows.Forms.IMessageFilter, IDisposable
     Select Case m.Msg
       Case WM_HOTKEY
         Dim objHotKey As clsHotKeyEntry = mobjHotKeys.HotKey(m.WParam.ToInt32)
-        RaiseEvent HotKeyPressed(New clsHotKeyEventArgs(objHotKey.Name, objHotKey.Key, objHotKey.Modifiers, objHotKey.Global))
+        If objHotKey IsNot Nothing Then
+          RaiseEvent HotKeyPressed(New clsHotKeyEventArgs(objHotKey.Name, objHotKey.Key, objHotKey.Modifiers, objHotKey.Global))
+        End If
       Case WM_KEYDOWN, WM_SYSKEYDOWN
         Dim intKey As Keys = CType(m.WParam.ToInt32, Keys)
         Dim intModifiers As enumModifiers = GetModifierKeys()
@@ -251,5 +256,6 @@ Public Class clsHotkey : Implements Windows.Forms.IMessageFilter, IDisposable
 
   Public Sub Dispose() Implements System.IDisposable.Dispose
     RemoveHotKeys()
+    Application.RemoveMessageFilter(Me)
   End Sub
 End Class
