@@ -83,6 +83,7 @@ Partial Public Class clsImage
                     ' A width-1 pen covers Width+1 pixels, so 1 is subtracted to keep the border
                     ' inside the image. At X=10 with width 100, it spans pixels 10 to 109.
                     objGraphics.DrawRectangle(objPen, New Rectangle(Me.Location.X, Me.Location.Y, Me.Size.Width - 1, Me.Size.Height - 1))
+                    objPen.Dispose()
                 End If
             End If
 
@@ -169,6 +170,7 @@ Partial Public Class clsImage
             Dim objBitmap As New Bitmap(intWidth, intHeight)
             Dim objGraphics As Graphics = Graphics.FromImage(objBitmap)
             objGraphics.DrawImage(objPicControl.Image, New Rectangle(0, 0, intWidth, intHeight), New Rectangle(New Point(intX, intY), New Size(intWidth, intHeight)), GraphicsUnit.Pixel)
+            objGraphics.Dispose()
             Me.mobjImage = objBitmap
             Me.SetSize(Me.mobjImage.Size)
         End If
@@ -186,16 +188,19 @@ Partial Public Class clsImage
                 ' Top and left handles shift Location by the same delta that Size shrinks, keeping
                 ' the opposite edge fixed. With (+5,+3) on 100x80 at (10,10), the result is
                 ' (15,13) and 95x77.
-                Me.Location = New Point(Me.Location.X + intXOffset, Me.Location.Y + intYOffset)
+                Dim objOldSize As Size = Me.Size
                 Me.SetSize(New Size(Me.Size.Width - intXOffset, Me.Size.Height - intYOffset))
+                Me.Location = New Point(Me.Location.X + objOldSize.Width - Me.Size.Width, Me.Location.Y + objOldSize.Height - Me.Size.Height)
 
             Case enumMoveMode.ResizeTopRight
-                Me.Location = New Point(Me.Location.X, Me.Location.Y + intYOffset)
+                Dim objOldSize As Size = Me.Size
                 Me.SetSize(New Size(Me.Size.Width + intXOffset, Me.Size.Height - intYOffset))
+                Me.Location = New Point(Me.Location.X, Me.Location.Y + objOldSize.Height - Me.Size.Height)
 
             Case enumMoveMode.ResizeBottomLeft
-                Me.Location = New Point(Me.Location.X + intXOffset, Me.Location.Y)
+                Dim objOldSize As Size = Me.Size
                 Me.SetSize(New Size(Me.Size.Width - intXOffset, Me.Size.Height + intYOffset))
+                Me.Location = New Point(Me.Location.X + objOldSize.Width - Me.Size.Width, Me.Location.Y)
 
             Case enumMoveMode.ResizeBottomRight
                 Me.SetSize(New Size(Me.Size.Width + intXOffset, Me.Size.Height + intYOffset))
