@@ -81,6 +81,7 @@ Public Class clsPen
             End If
             objOldPointF = objObjPointF
         Next
+        objPen.Dispose()
 
 
         ' Reset so the highlight rectangle is drawn without anti-aliasing.
@@ -135,9 +136,9 @@ Public Class clsPen
         With objClon
             .Size = Me.Size
             .Location = Me.Location
-            ' Clone shares the original's list. AddPoint on either appends to both, until a move
-            ' replaces one side's list.
-            .mobjPoints = Me.mobjPoints
+            ' Clone gets its own copy of the original's list, so AddPoint on either affects only
+            ' that stroke.
+            .mobjPoints = New ArrayList(Me.mobjPoints)
         End With
         Return objClon
     End Function
