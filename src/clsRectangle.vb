@@ -135,6 +135,7 @@ Public Class clsRectangle
         objThis.Location = Location
         objThis.Color = Color
         objThis.LineWidth = LineWidth
+        objThis.LineStyle = LineStyle
         Return objThis
     End Function
 #End Region
