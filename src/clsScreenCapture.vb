@@ -29,6 +29,7 @@ Partial Public Class clsScreenCapture
         Public Declare Function GetIconInfo Lib "user32.dll" (ByVal hIcon As IntPtr, ByRef piconinfo As ICONINFO) As Boolean
         Public Declare Function GetCursorInfo Lib "user32.dll" (ByRef ci As CURSORINFO) As Boolean
         Public Declare Function CopyIcon Lib "user32.dll" (ByVal hIcon As IntPtr) As IntPtr
+        Public Declare Function DestroyIcon Lib "user32.dll" (ByVal hIcon As IntPtr) As Boolean
         Public Declare Function DeleteObject Lib "gdi32.dll" (ByVal hDc As IntPtr) As IntPtr
     End Class
 
@@ -347,11 +348,15 @@ Partial Public Class clsScreenCapture
                         Using objIcon As Icon = Icon.FromHandle(objHandle)
                             objImage = objIcon.ToBitmap
                         End Using
+                        User32.DeleteObject(objIconInfo.hbmMask)
+                        User32.DeleteObject(objIconInfo.hbmColor)
+                        User32.DestroyIcon(objHandle)
 
                         Dim objPoint As New Point(intPosX, intPosY)
                         Return New clsCursorInfo(objPoint, objImage)
 
                     End If
+                    User32.DestroyIcon(objHandle)
 
                 End If
             End If
