@@ -35,25 +35,29 @@ Public Class clsServerFactoryLoader
 
         If IsNothing(mobjServerFactoryList) Then
             SyncLock (mobjLock)
+                If IsNothing(mobjServerFactoryList) Then
 
                 ' List order is display order, and the first factory whose type matches wins in
                 ' GetFactory.
-                mobjServerFactoryList = New List(Of clsServerFactory)
+                Dim objList As New List(Of clsServerFactory)
 
-                mobjServerFactoryList.Add(New clsFogBugzServerFactory)
-                mobjServerFactoryList.Add(New clsGeminiServerFactory)
-                mobjServerFactoryList.Add(New clsBugTrackerNetServerFactory)
-                mobjServerFactoryList.Add(New clsOnTimeServerFactory)
-                mobjServerFactoryList.Add(New clsSharpForgeServerFactory)
-                mobjServerFactoryList.Add(New clsMantisServerFactory)
-                mobjServerFactoryList.Add(New clsDoneDoneServerFactory)
-                mobjServerFactoryList.Add(New clsJiraServerFactory)
-                mobjServerFactoryList.Add(New clsSpiraTestServerFactory)
-                mobjServerFactoryList.Add(New clsElementoolServerFactory)
-                mobjServerFactoryList.Add(New clsSkypeServerFactory)
-                mobjServerFactoryList.Add(New clsMailClientServerFactory)
-                mobjServerFactoryList.Add(New clsApplicationServerFactory)
+                objList.Add(New clsFogBugzServerFactory)
+                objList.Add(New clsGeminiServerFactory)
+                objList.Add(New clsBugTrackerNetServerFactory)
+                objList.Add(New clsOnTimeServerFactory)
+                objList.Add(New clsSharpForgeServerFactory)
+                objList.Add(New clsMantisServerFactory)
+                objList.Add(New clsDoneDoneServerFactory)
+                objList.Add(New clsJiraServerFactory)
+                objList.Add(New clsSpiraTestServerFactory)
+                objList.Add(New clsElementoolServerFactory)
+                objList.Add(New clsSkypeServerFactory)
+                objList.Add(New clsMailClientServerFactory)
+                objList.Add(New clsApplicationServerFactory)
 
+                mobjServerFactoryList = objList
+
+                End If
             End SyncLock
         End If
 
