@@ -48,13 +48,14 @@ Public Class clsSettingsValues
     Public Sub Save(ByVal strFile As String)
 
         ' Create directory if it not exists
-        If Not System.IO.Directory.Exists(System.IO.Path.GetDirectoryName(strFile)) Then
+        If System.IO.Path.GetDirectoryName(strFile) <> "" AndAlso Not System.IO.Directory.Exists(System.IO.Path.GetDirectoryName(strFile)) Then
             System.IO.Directory.CreateDirectory(System.IO.Path.GetDirectoryName(strFile))
         End If
 
         ' Overwrites the whole file. Section and setting names must be valid XML element names or
         ' writing throws.
         Dim objXmlTextWriter As New XmlTextWriter(strFile, System.Text.Encoding.UTF8)
+        Try
 
         objXmlTextWriter.WriteStartDocument()
 
@@ -83,7 +84,9 @@ Public Class clsSettingsValues
         objXmlTextWriter.WriteEndElement()
         objXmlTextWriter.WriteEndDocument()
 
+        Finally
         objXmlTextWriter.Close()
+        End Try
 
     End Sub
 
