@@ -164,7 +164,7 @@ Public Class clsText
     End Sub
 
     ''' <summary>
-    ''' Copies Size, Location, Text and Color. The Text and Color setters raise
+    ''' Copies Size, Location, Text, Font and Color. The Text, Font and Color setters raise
     ''' RaiseInvalidateCanvas on the copy.
     ''' </summary>
     Public Overrides Function Clone() As clsElement
@@ -174,6 +174,7 @@ Public Class clsText
         objText.Size = Me.Size
         objText.Location = Me.Location
         objText.Text = Me.Text
+        objText.Font = Me.Font
         objText.Color = Me.Color
 
         Return objText
