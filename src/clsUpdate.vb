@@ -37,13 +37,14 @@ Public Class clsUpdate
             End If
 
 
-            Dim objStreamReader As System.IO.StreamReader = New System.IO.StreamReader(objHttpWebRequest.GetResponse().GetResponseStream)
-
             Dim objXmlDocument As New XmlDocument
             objXmlDocument.XmlResolver = Nothing
-            objXmlDocument.LoadXml(objStreamReader.ReadToEnd)
 
-            objStreamReader.Close()
+            Using objWebResponse As WebResponse = objHttpWebRequest.GetResponse()
+                Using objStreamReader As System.IO.StreamReader = New System.IO.StreamReader(objWebResponse.GetResponseStream)
+                    objXmlDocument.LoadXml(objStreamReader.ReadToEnd)
+                End Using
+            End Using
 
             Dim objXmlNode As XmlNode
             ' The feed must have an update root. Children match by name in any case and take their
