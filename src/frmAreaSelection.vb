@@ -23,6 +23,7 @@ Public Class frmAreaSelection
     Public Event Canceled(ByVal sender As Object, ByVal e As EventArgs)
 
     Private mblnShutdown As Boolean
+    Private mblnCanceling As Boolean
 
     Private Enum EnumTextPosition As Integer
         TopLeft = 1
@@ -57,6 +58,7 @@ Public Class frmAreaSelection
 
             mblnSelectionExists = False
 
+            If mobjImage IsNot Nothing Then mobjImage.Dispose()
             mobjImage = clsScreenCapture.GetAllScreenImage(objScreenRect)
 
             Me.Location = objScreenRect.Location
@@ -80,7 +82,9 @@ Public Class frmAreaSelection
             Dim objImageRect As New Rectangle(0, 0, mobjImage.Width, mobjImage.Height)
             Dim objBoundRect As Rectangle = Rectangle.Intersect(objSelectionRect, objImageRect)
 
-            Return New Bitmap(mobjImage).Clone(objBoundRect, Imaging.PixelFormat.Format24bppRgb)
+            Using objBitmap As New Bitmap(mobjImage)
+                Return objBitmap.Clone(objBoundRect, Imaging.PixelFormat.Format24bppRgb)
+            End Using
         Catch ex As Exception
             ErrorHandler(ex, Me)
             Return Nothing
@@ -92,7 +96,13 @@ Public Class frmAreaSelection
     ''' </summary>
     Public Sub Cancel()
         Try
-            Me.Hide()
+            If mblnCanceling Then Return
+            mblnCanceling = True
+            Try
+                Me.Hide()
+            Finally
+                mblnCanceling = False
+            End Try
             RaiseEvent Canceled(Me, New EventArgs)
         Catch ex As Exception
             ErrorHandler(ex, Me)
@@ -244,8 +254,8 @@ Public Class frmAreaSelection
 
     ''' <summary>
     ''' Draws a title and a text in a tinted box near objScreenPos. The box goes above and right by
-    ''' default. It flips below when there is no room above, and left when it would pass the screen
-    ''' width.
+    ''' default. It flips below when there is no room above, and left when it would pass the right
+    ''' edge of the screen under the point.
     ''' </summary>
     Private Sub DrawTextArea(ByVal strTitle As String, ByVal strText As String, ByVal objScreenPos As Point, ByVal objGraphics As Graphics)
 
@@ -267,17 +277,18 @@ Public Class frmAreaSelection
         ' This is only a gap between the point and the box; no arrow is drawn.
         Dim intArrrowSize As Integer = 10
 
-        Dim objScreen As Screen = Screen.FromPoint(objScreenPos)
+        Dim objAbsPos As Point = Me.PointToScreen(objScreenPos)
+        Dim objScreen As Screen = Screen.FromPoint(objAbsPos)
 
         Dim objTextPos As EnumTextPosition
         If objBoxSize.Height + intArrrowSize > objScreenPos.Y Then
-            If objScreenPos.X + objBoxSize.Width + intArrrowSize > objScreen.Bounds.Width Then
+            If objAbsPos.X + objBoxSize.Width + intArrrowSize > objScreen.Bounds.Right Then
                 objTextPos = EnumTextPosition.BottomLeft
             Else
                 objTextPos = EnumTextPosition.BottomRight
             End If
         Else
-            If objScreenPos.X + objBoxSize.Width + intArrrowSize > objScreen.Bounds.Width Then
+            If objAbsPos.X + objBoxSize.Width + intArrrowSize > objScreen.Bounds.Right Then
                 objTextPos = EnumTextPosition.TopLeft
             Else
                 objTextPos = EnumTextPosition.TopRight
