@@ -53,9 +53,9 @@ Public Class frmColorDropDownWindow
     Public Sub SelectColor(ByVal objColor As Color, ByVal blnHide As Boolean)
         Dim objColorButton As uctlColorButton
         For Each objColorButton In Me.mobjColorList
-            ' Color.Equals also compares named identity, so FromArgb(255, 0, 0) does not match the
-            ' Red swatch and leaves every swatch unselected.
-            objColorButton.Selected = objColorButton.Color.Equals(objColor)
+            ' Compare ARGB values, since Color.Equals also compares named identity and
+            ' FromArgb(255, 0, 0) would not match the Red swatch.
+            objColorButton.Selected = (objColorButton.Color.ToArgb() = objColor.ToArgb())
         Next
 
         RaiseEvent ColorSelected(Me, New clsColorEventArgs(objColor))
