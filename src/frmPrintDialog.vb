@@ -102,11 +102,11 @@ Public Class frmPrintDialog
                 ' The longer paper side gets the full inset extent, 20 pixels less than the
                 ' preview panel.
                 If intPaperHeight > intPaperWidth Then
-                    pnlPage.Width = CInt(intWidth / intPaperHeight * intPaperWidth)
+                    pnlPage.Width = CInt(intHeight / intPaperHeight * intPaperWidth)
                     pnlPage.Height = intHeight
                 Else
                     pnlPage.Width = intWidth
-                    pnlPage.Height = CInt(intHeight / intPaperWidth * intPaperHeight)
+                    pnlPage.Height = CInt(intWidth / intPaperWidth * intPaperHeight)
                 End If
 
                 pnlPage.Left = CInt((pnlPreview.Width / 2) - (pnlPage.Width / 2))
@@ -300,7 +300,7 @@ Public Class frmPrintDialog
                                                New Rectangle(intPageX, _
                                                              intY + CInt(dblHeight) + intLineHeight, _
                                                              intPageWidth, _
-                                                             intPageHeight - (intY + CInt(dblHeight) + intLineHeight)))
+                                                             intPageY + intPageHeight - (intY + CInt(dblHeight) + intLineHeight)))
 
                 End Select
             End If
@@ -511,6 +511,8 @@ Public Class frmPrintDialog
             End If
 
             InitSelectedPrinter()
+
+            InitPreview()
 
         Catch ex As Exception
             clsGEH.ErrorHandler(ex, Me)
