@@ -47,7 +47,7 @@ Public Class frmPropertiesBase
     Private Sub frmProperties_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         Try
             ' Ordinary close requests are cancelled so the panel is kept and only hidden.
-            e.Cancel = Not mblnShutdown
+            e.Cancel = Not mblnShutdown AndAlso e.CloseReason <> System.Windows.Forms.CloseReason.FormOwnerClosing
         Catch ex As Exception
             clsGEH.ErrorHandler(ex, Me)
         End Try
