@@ -47,6 +47,11 @@ Public Class frmStart
     Private mdtmDelayedScreenshotStart As Date
     Private mdtmDelayedScreenshotFinish As Date
 
+    'icon handle of the clock frame currently shown in the notify area
+    Private mhTimeIcon As IntPtr
+
+    Private Declare Function DestroyIcon Lib "user32.dll" (ByVal hIcon As IntPtr) As Boolean
+
 #End Region
 
 #Region "Form Events"
@@ -458,13 +463,14 @@ Public Class frmStart
     End Sub
 
     ''' <summary>
-    ''' Any failure of Process.Start is swallowed, so a bad command gives no message.
+    ''' Any failure of Process.Start is passed to the error handler, so a bad command is reported.
     ''' </summary>
     Private Sub ExecuteCommand(ByVal strCommand As String)
         Try
             System.Diagnostics.Process.Start(strCommand)
 
         Catch ex As Exception
+            clsGEH.ErrorHandler(ex, Me)
         End Try
     End Sub
 
@@ -908,7 +914,17 @@ Public Class frmStart
 
                 ' This keeps the index inside the clock image list.
                 If ImageListTime.Images.Count > intTimeImageIndex Then
-                    NotifyIcon.Icon = Icon.FromHandle(New Bitmap(ImageListTime.Images(intTimeImageIndex)).GetHicon)
+                    Dim hIcon As IntPtr
+                    Using objImage As Image = ImageListTime.Images(intTimeImageIndex)
+                        Using objBitmap As New Bitmap(objImage)
+                            hIcon = objBitmap.GetHicon
+                        End Using
+                    End Using
+                    NotifyIcon.Icon = Icon.FromHandle(hIcon)
+                    If mhTimeIcon <> IntPtr.Zero Then
+                        DestroyIcon(mhTimeIcon)
+                    End If
+                    mhTimeIcon = hIcon
                 End If
             End If
 

@@ -9,13 +9,15 @@
  * an X ClientMessage that Mono's X11 driver turns into a posted message. Atoms are only numbered.
  * The window functions walk the X server's top-level windows (Mono's window handles are X window
  * ids): their stacking order, visibility, title and rectangle. There are no cursor handles, so the
- * cursor functions answer "none", and the program goes its usual way for that case.
+ * cursor functions answer "none", and the program goes its usual way for that case. An icon
+ * handle from Mono's Bitmap.GetHicon is a libgdiplus image, so DestroyIcon disposes that image.
  *
- * Built with: gcc -shared -fPIC -o libwinapi.so winapi.c -lX11 -lpthread
+ * Built with: gcc -shared -fPIC -o libwinapi.so winapi.c -lX11 -lpthread -ldl
  */
 #include <X11/Xlib.h>
 #include <X11/Xatom.h>
 #include <X11/keysym.h>
+#include <dlfcn.h>
 #include <poll.h>
 #include <pthread.h>
 #include <stddef.h>
@@ -393,6 +395,18 @@ void *CopyIcon(void *icon)
 int GetIconInfo(void *icon, void *info)
 {
     return 0;
+}
+
+int DestroyIcon(void *icon)
+{
+    void *objGdiPlus = dlopen("libgdiplus.so.0", RTLD_LAZY | RTLD_NOLOAD); /* loaded by Mono */
+    int (*GdipDisposeImage)(void *) = NULL;
+
+    if (objGdiPlus != NULL) {
+        GdipDisposeImage = (int (*)(void *))dlsym(objGdiPlus, "GdipDisposeImage");
+        dlclose(objGdiPlus);
+    }
+    return icon != NULL && GdipDisposeImage != NULL && GdipDisposeImage(icon) == 0;
 }
 
 /* ---- gdi32 ---- */
