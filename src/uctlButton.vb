@@ -257,11 +257,12 @@ Public Class uctlButton
                     Dim objPoint As New Point(CInt(Me.Width / 2 - objImage.Width / 2), CInt(Me.Height / 2 - objImage.Height / 2))
 
                     If Me.Enabled Then
-                        e.Graphics.DrawImage(mobjImageList.Images(intImageIndex), objPoint)
+                        e.Graphics.DrawImage(objImage, objPoint)
                     Else
                         ' A disabled button draws the image greyed against BackColor.
-                        ControlPaint.DrawImageDisabled(e.Graphics, mobjImageList.Images(intImageIndex), objPoint.X, objPoint.Y, Me.BackColor)
+                        ControlPaint.DrawImageDisabled(e.Graphics, objImage, objPoint.X, objPoint.Y, Me.BackColor)
                     End If
+                    objImage.Dispose()
 
                 End If
             End If
@@ -302,7 +303,17 @@ Public Class uctlButton
 
 #Region " Private Functions "
 
+    Private Sub DisposePens()
+        If Not IsNothing(mobjSelectedBorderPen) Then mobjSelectedBorderPen.Dispose()
+        If Not IsNothing(mobjSelectedBackPen) Then mobjSelectedBackPen.Dispose()
+        If Not IsNothing(mobjMouseOverBorderPen) Then mobjMouseOverBorderPen.Dispose()
+        If Not IsNothing(mobjMouseOverBackPen) Then mobjMouseOverBackPen.Dispose()
+        If Not IsNothing(mobjMouseDownBorderPen) Then mobjMouseDownBorderPen.Dispose()
+        If Not IsNothing(mobjMouseDownBackPen) Then mobjMouseDownBackPen.Dispose()
+    End Sub
+
     Private Sub InitColors()
+        DisposePens()
         mobjSelectedBorderPen = New Pen(mobjColorSelectedBorder)
         mobjSelectedBackPen = New Pen(mobjColorSelectedBack)
         mobjMouseOverBorderPen = New Pen(mobjColorMouseOverBorder)
