@@ -19,10 +19,11 @@ Public Class uctlColorButton
     End Sub
 
     Private Sub uctlColor_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
-        Dim objPen As New System.Drawing.Pen(mobjColor)
-        ' Swatch inset 3 px: at 18x18 the fill is 11x11.
-        e.Graphics.FillRectangle(objPen.Brush, 3, 3, Me.Width - 7, Me.Height - 7)
-        e.Graphics.DrawRectangle(Pens.Black, 3, 3, Me.Width - 7, Me.Height - 7)
+        Using objPen As New System.Drawing.Pen(mobjColor), objBrush As System.Drawing.Brush = objPen.Brush
+            ' Swatch inset 3 px: at 18x18 the fill is 11x11.
+            e.Graphics.FillRectangle(objBrush, 3, 3, Me.Width - 7, Me.Height - 7)
+            e.Graphics.DrawRectangle(Pens.Black, 3, 3, Me.Width - 7, Me.Height - 7)
+        End Using
     End Sub
 
 End Class
