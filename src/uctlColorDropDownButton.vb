@@ -26,10 +26,11 @@ Public Class uctlColorDropDownButton
     End Sub
 
     Friend Overrides Sub OnPaintButton(ByVal g As System.Drawing.Graphics)
-        Dim objPen As New System.Drawing.Pen(mobjColor)
-        ' Fixed 16x15 swatch, not scaled to the control size.
-        g.FillRectangle(objPen.Brush, 3, 3, 16, 15)
-        g.DrawRectangle(Pens.Black, 3, 3, 16, 15)
+        Using objPen As New System.Drawing.Pen(mobjColor), objBrush As System.Drawing.Brush = objPen.Brush
+            ' Fixed 16x15 swatch, not scaled to the control size.
+            g.FillRectangle(objBrush, 3, 3, 16, 15)
+            g.DrawRectangle(Pens.Black, 3, 3, 16, 15)
+        End Using
     End Sub
 
     Friend Overrides Sub InitOpenWindow()
