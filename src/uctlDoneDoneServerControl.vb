@@ -399,6 +399,7 @@ Public Class uctlDoneDoneServerControl
     ''' This is called on a thread-pool thread, so completion is marshalled back to the UI thread.
     ''' </summary>
     Private Sub SendCallback(ByVal result As IAsyncResult)
+        mobjSend.EndInvoke(result)
         Me.Invoke(mobjSendComplete)
     End Sub
 
