@@ -15,9 +15,14 @@ Partial Public Class uctlDropDownButton
             Return mfrmDropDownWindow
         End Get
         Set(ByVal value As frmDropDownWindow)
+            If Not IsNothing(mfrmDropDownWindow) Then
+                RemoveHandler mfrmDropDownWindow.VisibleChanged, AddressOf DropDownWindow_VisibleChanged
+            End If
             mfrmDropDownWindow = value
             ' VisibleChanged drives DropDownWindowOpen and DropDownWindowClosed.
-            AddHandler mfrmDropDownWindow.VisibleChanged, AddressOf DropDownWindow_VisibleChanged
+            If Not IsNothing(mfrmDropDownWindow) Then
+                AddHandler mfrmDropDownWindow.VisibleChanged, AddressOf DropDownWindow_VisibleChanged
+            End If
         End Set
     End Property
 
