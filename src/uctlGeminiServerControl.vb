@@ -194,7 +194,7 @@ Public Class uctlGeminiServerControl
 
 			objComment.Attachment = New FileEN
 			objComment.Attachment.ContentLength = imgBuffer.Length
-			objComment.Attachment.ContentType = "image/pjpeg"
+			objComment.Attachment.ContentType = "image/png"
 			objComment.Attachment.FileName = clsNLS.NLS.GetTranslation(154) & ".png"
 			objComment.Attachment.ProjectID = objComment.ProjectID
 			objComment.Attachment.IssueID = objComment.IssueID
@@ -276,6 +276,7 @@ Public Class uctlGeminiServerControl
 	Private Sub SendCallback(ByVal result As IAsyncResult)
 		' This callback fires even after an early Return, so SendComplete runs once for every
 		' send.
+		mobjSend.EndInvoke(result)
 		Invoke(mobjSendComplete)
 	End Sub
 
