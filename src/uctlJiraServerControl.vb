@@ -354,6 +354,7 @@ Public Class uctlJiraServerControl
     ''' Runs on the worker thread, so completion is marshalled to the UI thread.
     ''' </summary>
     Private Sub SendCallback(ByVal result As System.IAsyncResult)
+        mobjSend.EndInvoke(result)
         Me.Invoke(mobjSendComplete)
     End Sub
 
