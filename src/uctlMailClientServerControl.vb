@@ -80,7 +80,6 @@ Public Class uctlMailClientServerControl
             ' GetImage is evaluated here on the UI thread; the mailing runs on a thread-pool
             ' thread and SendCallback brings the result back.
             mobjSend.BeginInvoke(GetImage, objServer, mobjSendCallback, Nothing)
-            RaiseEndSending(True)
 
         Catch ex As Exception
             clsGEH.ErrorHandler(ex, Me)
@@ -178,6 +177,7 @@ Public Class uctlMailClientServerControl
             If mblnShowMessage = True Then
                 MessageBox.Show(mstrSendMessage, "RallaLin", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
+            RaiseEndSending(mblnSendSuccess)
         Catch ex As Exception
             clsGEH.ErrorHandler(ex, Me)
         End Try
