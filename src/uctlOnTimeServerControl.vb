@@ -320,6 +320,10 @@ Public Class uctlOnTimeServerControl
                               vbCrLf + _
                               ex.Message
 
+        Finally
+
+            If objImage IsNot Nothing Then objImage.Dispose()
+
         End Try
 
     End Sub
@@ -448,6 +452,7 @@ Public Class uctlOnTimeServerControl
 
         ' The callback arrives on the worker thread. Invoke moves SendComplete onto the UI thread,
         ' which it needs because it raises events and shows a MessageBox.
+        mobjSend.EndInvoke(result)
         Me.Invoke(mobjSendComplete)
 
     End Sub
