@@ -114,7 +114,7 @@ Public Class uctlServerControlSelection
         Try
             Dim intTextLeft As Integer
 
-            If cmbServer.SelectedIndex > -1 Then
+            If e.Index > -1 Then
 
                 'servers combo
 
