@@ -311,7 +311,8 @@ Public Class uctlSharpForgeServerControl
             If File.Exists(strBrowserPath) Then
 
                 Dim strPath As String = objServer.URL & "/p/" & Me.mstrProjectCode & "/WorkItem/" & intWorkItemID & ".aspx"
-                Process.Start(strBrowserPath, strPath)
+                Using objBrowserProcess As Process = Process.Start(strBrowserPath, strPath)
+                End Using
 
             Else
 
@@ -434,6 +435,7 @@ Public Class uctlSharpForgeServerControl
     ''' Runs on the worker thread when Send ends, and hands completion to the UI thread.
     ''' </summary>
     Private Sub SendCallback(ByVal result As System.IAsyncResult)
+        Me.mobjSend.EndInvoke(result)
         Me.Invoke(Me.mobjSendComplete)
     End Sub
 
