@@ -59,7 +59,8 @@ Public Class uctlSkypeServerControl
             ' If the executable is missing, the image is already saved. Exit Sub skips the cleanup
             ' below, so the file stays until a later successful send.
             If System.IO.File.Exists(objServer.Path) Then
-                System.Diagnostics.Process.Start(objServer.Path, "/sendto: """ & strFilePath & """")
+                Using objProcess As System.Diagnostics.Process = System.Diagnostics.Process.Start(objServer.Path, "/sendto: """ & strFilePath & """")
+                End Using
             Else
                 mblnSendSuccess = False
                 mblnShowMessage = True
@@ -96,6 +97,7 @@ Public Class uctlSkypeServerControl
     Private Sub SendCallback(ByVal result As IAsyncResult)
         ' The callback runs on a worker thread. Invoke moves SendComplete onto the UI thread,
         ' which raising events and showing the message need.
+        mobjSend.EndInvoke(result)
         Me.Invoke(mobjSendComplete)
     End Sub
 
