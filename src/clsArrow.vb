@@ -234,6 +234,7 @@ Public Class clsArrow
         objArrow.Location = Me.Location
         objArrow.Color = Me.Color
         objArrow.LineWidth = Me.LineWidth
+        objArrow.LineStyle = Me.LineStyle
 
         Return objArrow
 

@@ -269,6 +269,7 @@ Public Class clsEllipse
         objEllipse.Location = Me.Location
         objEllipse.Color = Me.Color
         objEllipse.LineWidth = Me.LineWidth
+        objEllipse.LineStyle = Me.LineStyle
 
         Return objEllipse
 

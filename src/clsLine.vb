@@ -237,6 +237,7 @@ Public Class clsLine
         objLine.Location = Me.Location
         objLine.Color = Me.Color
         objLine.LineWidth = Me.LineWidth
+        objLine.LineStyle = Me.LineStyle
 
         Return objLine
 

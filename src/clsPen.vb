@@ -136,6 +136,9 @@ Public Class clsPen
         With objClon
             .Size = Me.Size
             .Location = Me.Location
+            .Color = Me.Color
+            .LineWidth = Me.LineWidth
+            .LineStyle = Me.LineStyle
             ' Clone gets its own copy of the original's list, so AddPoint on either affects only
             ' that stroke.
             .mobjPoints = New ArrayList(Me.mobjPoints)

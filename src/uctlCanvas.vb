@@ -438,26 +438,6 @@ Public Class uctlCanvas
         Return Nothing
     End Function
 
-    ''' <summary>
-    ''' The element classes' Clone leaves out some settings (line style, and the font of texts),
-    ''' so they are copied here.
-    ''' </summary>
-    Private Function CloneElement(ByVal objElement As clsElement) As clsElement
-        Dim objClone As clsElement = objElement.Clone()
-        If TypeOf objElement Is clsShape Then
-            With DirectCast(objClone, clsShape)
-                .Color = DirectCast(objElement, clsShape).Color
-                .LineWidth = DirectCast(objElement, clsShape).LineWidth
-                .LineStyle = DirectCast(objElement, clsShape).LineStyle
-            End With
-        ElseIf TypeOf objElement Is clsText Then
-            DirectCast(objClone, clsText).Font = DirectCast(objElement, clsText).Font
-        ElseIf TypeOf objElement Is clsHighlight Then
-            DirectCast(objClone, clsHighlight).Color = DirectCast(objElement, clsHighlight).Color
-        End If
-        Return objClone
-    End Function
-
     Private Sub mobjElements_InvalidateCanvas(ByVal sender As Object, ByVal e As EventArgs) Handles mobjElements.InvalidateCanvas
         Try
             Me.Invalidate()
@@ -533,7 +513,7 @@ Public Class uctlCanvas
         Next
         mobjClipboardElements.Clear()
         For Each objElement As clsElement In objSelected
-            mobjClipboardElements.Add(CloneElement(objElement))
+            mobjClipboardElements.Add(objElement.Clone())
         Next
     End Sub
 
@@ -548,7 +528,7 @@ Public Class uctlCanvas
         End If
         DeselectAll()
         For Each objElement As clsElement In mobjClipboardElements
-            Dim objClone As clsElement = CloneElement(objElement)
+            Dim objClone As clsElement = objElement.Clone()
             objClone.Move(PASTE_OFFSET, PASTE_OFFSET)
             objClone.Selected = True
             mobjElements.Add(objClone)
