@@ -68,7 +68,7 @@ Public Class frmServerType
 
     Private Sub cmbServerType_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles cmbServerType.DrawItem
         Try
-            If cmbServerType.SelectedIndex > -1 Then
+            If e.Index > -1 Then
 
                 Dim objServerTypes As clsServerFactory = cmbServerType.Items(e.Index)
 
