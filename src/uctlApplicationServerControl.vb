@@ -105,11 +105,14 @@ Public Class uctlApplicationServerControl
             mblnSendSuccess = False
             mblnShowMessage = True
             mstrSendMessage = clsNLS.NLS.GetTranslation(139) & vbNewLine & vbNewLine & ex.Message & vbNewLine & vbNewLine & ex.StackTrace
+        Finally
+            If objImage IsNot Nothing Then objImage.Dispose()
         End Try
     End Sub
 
     Private Sub SendCallback(ByVal result As System.IAsyncResult)
         ' This runs on the worker thread. Invoke moves SendComplete onto the control's UI thread.
+        mobjSend.EndInvoke(result)
         Me.Invoke(mobjSendComplete)
     End Sub
 

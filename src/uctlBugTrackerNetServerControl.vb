@@ -256,7 +256,8 @@ Public Class uctlBugTrackerNetServerControl
             ' failure, so numAttachBugID stays as it was.
             If File.Exists(strBrowserPath) Then
                 Dim strUrl As String = objServer.URL + "/edit_bug.aspx?id=" & intBugID.ToString
-                Process.Start(strBrowserPath, strUrl)
+                Using objBrowserProcess As Process = Process.Start(strBrowserPath, strUrl)
+                End Using
             Else
                 mblnSendSuccess = False
                 mblnShowMessage = True
@@ -275,6 +276,8 @@ Public Class uctlBugTrackerNetServerControl
             mblnSendSuccess = False
             mblnShowMessage = True
             mstrSendMessage = clsNLS.NLS.GetTranslation(139) & ControlChars.CrLf & ControlChars.CrLf & ex.Message & ControlChars.CrLf & ControlChars.CrLf & ex.StackTrace
+        Finally
+            If objImage IsNot Nothing Then objImage.Dispose()
         End Try
 
     End Sub
@@ -323,6 +326,7 @@ Public Class uctlBugTrackerNetServerControl
     ''' Runs on a thread-pool thread. Invoke moves the completion onto the UI thread.
     ''' </summary>
     Private Sub SendCallback(ByVal result As IAsyncResult)
+        mobjSend.EndInvoke(result)
         Invoke(mobjSendComplete)
     End Sub
 

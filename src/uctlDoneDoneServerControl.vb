@@ -270,7 +270,8 @@ Public Class uctlDoneDoneServerControl
             ' browser.
             Dim strBrowserPath As String = GetDefaultBrowserPath()
             If System.IO.File.Exists(strBrowserPath) Then
-                Process.Start(strBrowserPath, strURL)
+                Using objBrowserProcess As Process = Process.Start(strBrowserPath, strURL)
+                End Using
             Else
                 mblnSendSuccess = False
                 mblnShowMessage = True
@@ -297,6 +298,8 @@ Public Class uctlDoneDoneServerControl
             ' Any other failure shows the exception text and its stack trace.
             mstrSendMessage = NLS.GetTranslation(139) & vbNewLine & vbNewLine & ex.Message & vbNewLine & vbNewLine & ex.StackTrace
 
+        Finally
+            If objImage IsNot Nothing Then objImage.Dispose()
         End Try
     End Sub
 

@@ -282,7 +282,8 @@ Partial Public Class uctlElementoolServerControl
             If System.IO.File.Exists(strProcess) Then
                 ' Missing names become empty strings before escaping.
                 Dim strArguments As String = mstrElementoolURL & "/Services/Common/quickview.aspx?usrname=" & Uri.EscapeDataString(If(mstrUserName, "")) & "&accntname=" & Uri.EscapeDataString(If(objServer.AccountName, "")) & "&issueno=" & intIssueID
-                Process.Start(strProcess, strArguments)
+                Using objBrowserProcess As Process = Process.Start(strProcess, strArguments)
+                End Using
             Else
                 ' The issue and attachment are already saved at this point.
                 mblnSendSuccess = False
@@ -302,6 +303,8 @@ Partial Public Class uctlElementoolServerControl
             mblnSendSuccess = False
             mblnShowMessage = True
             mstrSendMessage = clsNLS.NLS.GetTranslation(139) & ControlChars.NewLine & ControlChars.NewLine & ex.Message & ControlChars.NewLine & ControlChars.NewLine & ex.StackTrace
+        Finally
+            If objImage IsNot Nothing Then objImage.Dispose()
         End Try
 
     End Sub

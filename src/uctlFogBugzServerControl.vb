@@ -75,7 +75,9 @@ Public Class uctlFogBugzServerControl
             ' The PNG is sent as Base64 and then URL-encoded, because the '+', '/' and '=' in
             ' Base64 would otherwise be misread in a form-encoded body.
             Dim strPost As String = "pg=pgSubmitScreenshot&fSaveOnly=1&cImageFragments=1&base64png1="
-            strPost = strPost & HttpUtility.UrlEncode(clsHelper.ImageToBase64(GetImage, ImageFormat.Png))
+            Using objImage As Image = GetImage
+                strPost = strPost & HttpUtility.UrlEncode(clsHelper.ImageToBase64(objImage, ImageFormat.Png))
+            End Using
 
             mfrmFogBugzSend = New frmFogBugzSend
             ' Handlers are attached before Navigate so that no event is missed; SendComplete
@@ -133,7 +135,8 @@ Public Class uctlFogBugzServerControl
                 Dim strBrowserPath As String = clsHelper.GetDefaultBrowserPath()
 
                 If System.IO.File.Exists(strBrowserPath) Then
-                    Process.Start(strBrowserPath, strURL)
+                    Using objBrowserProcess As Process = Process.Start(strBrowserPath, strURL)
+                    End Using
                     SendComplete(True)
                 Else
                     SendComplete(False)

@@ -210,7 +210,8 @@ Public Class uctlGeminiServerControl
 			If IO.File.Exists(strBrowserPath) Then
 				Dim strAgrument As String = _
 				objServer.URL & "/Default.aspx?p=" & objIssue.ProjectID.ToString() & "&i=" & intIssueID.ToString()
-				Process.Start(strBrowserPath, strAgrument)
+				Using objBrowserProcess As Process = Process.Start(strBrowserPath, strAgrument)
+				End Using
 			Else
 				mblnSendSuccess = False
 				mblnShowMessage = True
@@ -232,6 +233,8 @@ Public Class uctlGeminiServerControl
 			mblnShowMessage = True
 			mstrSendMessage = clsNLS.NLS.GetTranslation(139) & vbCrLf & vbCrLf & _
 			ex.Message() & vbCrLf & vbCrLf & ex.StackTrace
+		Finally
+			If objImage IsNot Nothing Then objImage.Dispose()
 		End Try
 
 	End Sub

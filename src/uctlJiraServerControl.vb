@@ -229,7 +229,8 @@ Public Class uctlJiraServerControl
             ' If no browser is found, the attachment is already on the server but the send is
             ' still reported as failed.
             If System.IO.File.Exists(strBrowser) Then
-                Process.Start(strBrowser, objServer.URL & "/browse/" & strIssueKey)
+                Using objBrowserProcess As Process = Process.Start(strBrowser, objServer.URL & "/browse/" & strIssueKey)
+                End Using
             Else
                 mblnSendSuccess = False
                 mblnShowMessage = True
@@ -248,6 +249,8 @@ Public Class uctlJiraServerControl
             mblnShowMessage = True
             ' Unexpected errors show the raw message and the stack trace.
             mstrSendMessage = NLS.GetTranslation(139) & vbCrLf & vbCrLf & ex.Message & vbCrLf & vbCrLf & ex.StackTrace
+        Finally
+            If objImage IsNot Nothing Then objImage.Dispose()
         End Try
     End Sub
 

@@ -160,6 +160,8 @@ Public Class uctlMailClientServerControl
             mblnSendSuccess = False
             mblnShowMessage = True
             mstrSendMessage = NLS.GetTranslation(139) & vbNewLine & vbNewLine & ex.Message & vbNewLine & vbNewLine & ex.StackTrace
+        Finally
+            If objImage IsNot Nothing Then objImage.Dispose()
         End Try
     End Sub
 
@@ -167,6 +169,7 @@ Public Class uctlMailClientServerControl
     ''' Runs on the worker thread; Invoke blocks until SendComplete has run on the UI thread.
     ''' </summary>
     Private Sub SendCallback(ByVal result As IAsyncResult)
+        mobjSend.EndInvoke(result)
         Me.Invoke(mobjSendComplete)
 
     End Sub

@@ -368,7 +368,8 @@ Public Class uctlMantisServerControl
             ' failed send.
             If File.Exists(strBrowserPath) Then
                 Dim strURL As String = objServer.URL + "/view.php?id=" + intBugID.ToString()
-                System.Diagnostics.Process.Start(strBrowserPath, strURL)
+                Using objBrowserProcess As System.Diagnostics.Process = System.Diagnostics.Process.Start(strBrowserPath, strURL)
+                End Using
             Else
                 mblnSendSuccess = False
                 mblnShowMessage = True
@@ -388,6 +389,8 @@ Public Class uctlMantisServerControl
             mblnSendSuccess = False
             mblnShowMessage = True
             mstrSendMessage = clsNLS.NLS.GetTranslation(139) + ControlChars.NewLine + ControlChars.NewLine + ex.Message + ControlChars.NewLine + ControlChars.NewLine + ex.StackTrace
+        Finally
+            If objImage IsNot Nothing Then objImage.Dispose()
         End Try
 
     End Sub
@@ -494,6 +497,7 @@ Public Class uctlMantisServerControl
     Private Sub SendCallback(ByVal result As System.IAsyncResult)
         ' This runs on the pool thread when Send returns. Invoke moves completion to the UI
         ' thread, where controls may be touched.
+        mobjSend.EndInvoke(result)
         Me.Invoke(mobjSendComplete)
     End Sub
 

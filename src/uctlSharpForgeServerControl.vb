@@ -349,6 +349,8 @@ Public Class uctlSharpForgeServerControl
             Me.mblnShowMessage = True
             Me.mstrSendMessage = clsNLS.NLS.GetTranslation(139) & vbCrLf & vbCrLf & clsNLS.NLS.GetTranslation(27) & vbCrLf & vbCrLf & ex.Message
 
+        Finally
+            If objImage IsNot Nothing Then objImage.Dispose()
         End Try
     End Sub
 

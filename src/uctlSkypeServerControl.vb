@@ -91,6 +91,8 @@ Public Class uctlSkypeServerControl
                               ControlChars.NewLine & _
                               ex.Message & ControlChars.NewLine & ControlChars.NewLine & _
                               ex.StackTrace
+        Finally
+            If objImage IsNot Nothing Then objImage.Dispose()
         End Try
     End Sub
 

@@ -251,7 +251,8 @@ Public Class uctlSpiraTestServerControl
             If File.Exists(strBrowserPath) Then
                 ' For a Task with ID 42, this opens the server URL followed by
                 ' "/TaskDetails.aspx?taskId=42".
-                System.Diagnostics.Process.Start(strBrowserPath, objServer.URL & strURL & intObjectID)
+                Using objBrowserProcess As System.Diagnostics.Process = System.Diagnostics.Process.Start(strBrowserPath, objServer.URL & strURL & intObjectID)
+                End Using
             Else
                 mblnSendSuccess = False
                 mblnShowMessage = True
@@ -281,6 +282,8 @@ Public Class uctlSpiraTestServerControl
                 ex.Message & ControlChars.NewLine & ControlChars.NewLine & _
                 ex.StackTrace
 
+        Finally
+            If objImage IsNot Nothing Then objImage.Dispose()
         End Try
 
     End Sub
@@ -372,6 +375,7 @@ Public Class uctlSpiraTestServerControl
     ''' after marshalling to the UI thread.
     ''' </summary>
     Private Sub SendCallback(ByVal result As IAsyncResult)
+        mobjSend.EndInvoke(result)
         Me.Invoke(mobjSendComplete)
     End Sub
 
