@@ -64,6 +64,15 @@ Public Class EditorTests
         Drag(frm, intX1, intY1, intX2, intY2)
     End Sub
 
+    ''' <summary>Selects the one element under the point and copies and pastes it (Ctrl+C, Ctrl+V).</summary>
+    Private Shared Sub CopyAndPaste(ByVal frm As frmMain, ByVal intX As Integer, ByVal intY As Integer)
+        frm.InitEditMode(enumEditMode.None)
+        Click(frm, intX, intY)
+        frm.CopyToClipboard()
+        frm.PasteFromClipboard()
+        Assert.Equal(2, frm.uctlCanvas.ElementCount)
+    End Sub
+
     Private Shared Function Pixel(ByVal frm As frmMain, ByVal intX As Integer, ByVal intY As Integer) As Color
         Using objImage As Bitmap = DirectCast(frm.uctlCanvas.GetImage(), Bitmap)
             Return objImage.GetPixel(intX, intY)
@@ -407,13 +416,15 @@ Public Class EditorTests
 
                 ' Copy and paste (Ctrl+C, Ctrl+V) of a selected rectangle: the copy is offset
                 Draw(frm, enumEditMode.Rectangle, 60, 20, 100, 60)
-                frm.InitEditMode(enumEditMode.None)
-                Click(frm, 61, 40)
-                frm.CopyToClipboard()
-                frm.PasteFromClipboard()
-                Assert.Equal(2, frm.uctlCanvas.ElementCount)
+                CopyAndPaste(frm, 61, 40)
                 Assert.True(IsRed(Pixel(frm, 71, 50)))
                 Assert.True(IsRed(Pixel(frm, 61, 40)))
+
+                ' A pasted inverted highlight is one too: where it overlaps its original, nothing is shaded
+                frm.RemoveAllElements()
+                Draw(frm, enumEditMode.HighlightReverse, 20, 20, 80, 60)
+                CopyAndPaste(frm, 50, 45)
+                Assert.True(IsWhite(Pixel(frm, 50, 45)))
 
                 ' Image from a file is added as an element at the top left
                 frm.RemoveAllElements()
@@ -471,8 +482,13 @@ Public Class EditorTests
                                                       If TypeOf frmDialog Is frmPrintDialog Then
                                                           Dim frmPrint As frmPrintDialog = DirectCast(frmDialog, frmPrintDialog)
                                                           objPrintImage = DirectCast(GetType(frmPrintDialog).GetField("mobjImage", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frmPrint), Image)
-                                                          ' With a printer the page preview is laid out, without one the "no printer" note shows
-                                                          blnPreview = If(frmPrint.cmbPrinter.SelectedItem Is Nothing, Not frmPrint.pnlSettings.Visible, frmPrint.pnlPage.Width > 0 AndAlso frmPrint.pnlPage.Height > 0)
+                                                          ' With a printer the page preview is laid out in the paper's proportions, without one the "no printer" note shows
+                                                          If frmPrint.cmbPrinter.SelectedItem Is Nothing Then
+                                                              blnPreview = Not frmPrint.pnlSettings.Visible
+                                                          Else
+                                                              Dim objPaper As Printing.PaperSize = frmPrint.PageSetupDialog1.PageSettings.PaperSize
+                                                              blnPreview = Math.Abs(frmPrint.pnlPage.Width / frmPrint.pnlPage.Height - objPaper.Width / objPaper.Height) < 0.02
+                                                          End If
                                                           frmPrint.cmdCancel.PerformClick()
                                                           If frmPrint.Visible Then frmPrint.DialogResult = DialogResult.Cancel
                                                       End If
