@@ -37,25 +37,25 @@ Public Class clsServerFactoryLoader
             SyncLock (mobjLock)
                 If IsNothing(mobjServerFactoryList) Then
 
-                ' List order is display order, and the first factory whose type matches wins in
-                ' GetFactory.
-                Dim objList As New List(Of clsServerFactory)
+                    ' List order is display order, and the first factory whose type matches wins in
+                    ' GetFactory.
+                    Dim objList As New List(Of clsServerFactory)
 
-                objList.Add(New clsFogBugzServerFactory)
-                objList.Add(New clsGeminiServerFactory)
-                objList.Add(New clsBugTrackerNetServerFactory)
-                objList.Add(New clsOnTimeServerFactory)
-                objList.Add(New clsSharpForgeServerFactory)
-                objList.Add(New clsMantisServerFactory)
-                objList.Add(New clsDoneDoneServerFactory)
-                objList.Add(New clsJiraServerFactory)
-                objList.Add(New clsSpiraTestServerFactory)
-                objList.Add(New clsElementoolServerFactory)
-                objList.Add(New clsSkypeServerFactory)
-                objList.Add(New clsMailClientServerFactory)
-                objList.Add(New clsApplicationServerFactory)
+                    objList.Add(New clsFogBugzServerFactory)
+                    objList.Add(New clsGeminiServerFactory)
+                    objList.Add(New clsBugTrackerNetServerFactory)
+                    objList.Add(New clsOnTimeServerFactory)
+                    objList.Add(New clsSharpForgeServerFactory)
+                    objList.Add(New clsMantisServerFactory)
+                    objList.Add(New clsDoneDoneServerFactory)
+                    objList.Add(New clsJiraServerFactory)
+                    objList.Add(New clsSpiraTestServerFactory)
+                    objList.Add(New clsElementoolServerFactory)
+                    objList.Add(New clsSkypeServerFactory)
+                    objList.Add(New clsMailClientServerFactory)
+                    objList.Add(New clsApplicationServerFactory)
 
-                mobjServerFactoryList = objList
+                    mobjServerFactoryList = objList
 
                 End If
             End SyncLock

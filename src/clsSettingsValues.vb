@@ -57,35 +57,35 @@ Public Class clsSettingsValues
         Dim objXmlTextWriter As New XmlTextWriter(strFile, System.Text.Encoding.UTF8)
         Try
 
-        objXmlTextWriter.WriteStartDocument()
+            objXmlTextWriter.WriteStartDocument()
 
-        objXmlTextWriter.WriteStartElement("RallaLin")
-        ' FromFile never reads this attribute back.
-        objXmlTextWriter.WriteAttributeString("version", clsHelper.GetAppVersion)
+            objXmlTextWriter.WriteStartElement("RallaLin")
+            ' FromFile never reads this attribute back.
+            objXmlTextWriter.WriteAttributeString("version", clsHelper.GetAppVersion)
 
-        ' Write all sectionsettings
+            ' Write all sectionsettings
 
-        Dim strSection As String
-        Dim strName As String
+            Dim strSection As String
+            Dim strName As String
 
-        For Each strSection In mobjSections.Keys
+            For Each strSection In mobjSections.Keys
 
-            objXmlTextWriter.WriteStartElement(strSection)
+                objXmlTextWriter.WriteStartElement(strSection)
 
-            ' Write all settings in this section
-            For Each strName In mobjSections(strSection).Keys
-                objXmlTextWriter.WriteElementString(strName, mobjSections(strSection)(strName))
+                ' Write all settings in this section
+                For Each strName In mobjSections(strSection).Keys
+                    objXmlTextWriter.WriteElementString(strName, mobjSections(strSection)(strName))
+                Next
+
+                objXmlTextWriter.WriteEndElement()
+
             Next
 
             objXmlTextWriter.WriteEndElement()
-
-        Next
-
-        objXmlTextWriter.WriteEndElement()
-        objXmlTextWriter.WriteEndDocument()
+            objXmlTextWriter.WriteEndDocument()
 
         Finally
-        objXmlTextWriter.Close()
+            objXmlTextWriter.Close()
         End Try
 
     End Sub
