@@ -2,7 +2,7 @@ Imports System.Drawing.Imaging
 Imports System.Reflection
 
 ''' <summary>
-''' The editor (JOBS 11-16): frmMain and its canvas as frmStart joins them (Init, then an area
+''' The editor: frmMain and its canvas as frmStart joins them (Init, then an area
 ''' screenshot through SetAreaScreenshot, then FormShow). Toolbar buttons are clicked through their
 ''' Click event; the mouse is the canvas's own OnMouseDown/OnMouseMove/OnMouseUp; file dialogs are
 ''' answered by filling in their file name and pressing their Open/Save button.
@@ -114,7 +114,7 @@ Public Class EditorTests
 
 #End Region
 
-    ''' <summary>JOB 11: the area screenshot, None and an image file as the editor's background.</summary>
+    ''' <summary>The area screenshot, None and an image file as the editor's background.</summary>
     <Fact>
     Public Sub SourcesAreaNoneAndFileSetTheBackground()
         Dim strFile As String = TempFile(".png")
@@ -152,7 +152,7 @@ Public Class EditorTests
         End Try
     End Sub
 
-    ''' <summary>JOB 12: every drawing tool draws through the canvas's mouse handling and shows in the image.</summary>
+    ''' <summary>Every drawing tool draws through the canvas's mouse handling and shows in the image.</summary>
     <Fact>
     Public Sub EachDrawingToolDrawsIntoTheImage()
         Dim frm As frmMain = OpenEditor()
@@ -210,7 +210,7 @@ Public Class EditorTests
         End Try
     End Sub
 
-    ''' <summary>JOB 12: select, move, resize, nudge, delete (only with the canvas focused), z-order.</summary>
+    ''' <summary>Select, move, resize, nudge, delete (only with the canvas focused), z-order.</summary>
     <Fact>
     Public Sub SelectMoveDeleteAndZOrder()
         Dim frm As frmMain = OpenEditor()
@@ -287,7 +287,7 @@ Public Class EditorTests
         End Try
     End Sub
 
-    ''' <summary>JOB 12: a right click opens the element's properties window, which stays open while its fade timer ticks; a width picked there reaches the element.</summary>
+    ''' <summary>A right click opens the element's properties window, which stays open while its fade timer ticks; a width picked there reaches the element.</summary>
     <Fact>
     Public Sub PropertiesWindowStaysOpenAndChangesTheElement()
         Dim frm As frmMain = OpenEditor()
@@ -315,7 +315,7 @@ Public Class EditorTests
         End Try
     End Sub
 
-    ''' <summary>JOB 13: crop and remove crop; zoom in/out/reset and the wheel; rotate and flip; cursor.</summary>
+    ''' <summary>Crop and remove crop; zoom in/out/reset and the wheel; rotate and flip; cursor.</summary>
     <Fact>
     Public Sub CropZoomRotateFlipAndCursor()
         Dim frm As frmMain = OpenEditor()
@@ -392,7 +392,7 @@ Public Class EditorTests
         End Try
     End Sub
 
-    ''' <summary>JOB 14: image to and from the clipboard, copy and paste of elements, image from a file.</summary>
+    ''' <summary>Image to and from the clipboard, copy and paste of elements, image from a file.</summary>
     <Fact>
     Public Sub ClipboardAndImageFromFile()
         Dim strFile As String = TempFile(".bmp")
@@ -439,7 +439,7 @@ Public Class EditorTests
         End Try
     End Sub
 
-    ''' <summary>JOB 15: save as PNG, JPG and BMP through the editor's Save button and dialog.</summary>
+    ''' <summary>Save as PNG, JPG and BMP through the editor's Save button and dialog.</summary>
     <Fact>
     Public Sub SaveAsPngJpgAndBmp()
         Dim frm As frmMain = OpenEditor()
@@ -470,7 +470,7 @@ Public Class EditorTests
         End Try
     End Sub
 
-    ''' <summary>JOB 16: the print dialog opens on the editor's image and builds its preview.</summary>
+    ''' <summary>The print dialog opens on the editor's image and builds its preview.</summary>
     <Fact>
     Public Sub PrintDialogShowsTheEditorImage()
         Dim frm As frmMain = OpenEditor()

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Send jobs of FogBugz (21), Gemini (22), BugTracker.NET (23), OnTime (24) and SharpForge (25):
+''' Send jobs of FogBugz, Gemini, BugTracker.NET, OnTime and SharpForge:
 ''' the editor's screenshot goes through the server's own send control in frmMain to the
 ''' replacement server, which stores the item and the PNG and writes its journal; the item's page
 ''' reaches the stand-in browser.

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Send jobs 26-30 (Mantis, DoneDone, Jira, SpiraTest, Elementool): the editor's image is sent
+''' Send jobs of Mantis, DoneDone, Jira, SpiraTest and Elementool: the editor's image is sent
 ''' through the server's own send control as frmMain joins it, to the replacement server. Each
 ''' test checks the result, the journal lines the server stored with the PNG file it received, the
 ''' number box where the control shows the new ID, and the address handed to the stand-in browser.

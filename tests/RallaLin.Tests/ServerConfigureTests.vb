@@ -1,5 +1,5 @@
 ''' <summary>
-''' Configure job of each of the 13 server types (jobs 21-33): the factory opens the type's edit
+''' Configure job of each of the 13 server types: the factory opens the type's edit
 ''' form (new, then edit), the form is filled as a user would and closed with OK, the factory
 ''' returns the server, and SaveServer/LoadServer through a settings file give the same values
 ''' and the same grid text (ServerSettings).

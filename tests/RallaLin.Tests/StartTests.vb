@@ -1,7 +1,7 @@
 Imports System.Threading
 
 ''' <summary>
-''' The tray host as users start it: frmStart as the main form, its menu and timers (JOBS 1, 8-10).
+''' The tray host as users start it: frmStart as the main form, its menu and timers.
 ''' </summary>
 Public Class StartTests
 

@@ -1,9 +1,9 @@
 Imports System.Reflection
 
 ''' <summary>
-''' Tray capture and Settings jobs (JOBS 2-4, 6, 7, 18, 20) through the program's own forms: the
-''' tray host frmStart and its menu, the area overlay, the magnifier and the Settings dialog. Job 1
-''' is StartTests. Settings.xml is kept aside for each test and put back afterwards.
+''' Tray capture and Settings jobs through the program's own forms: the tray host frmStart and
+''' its menu, the area overlay, the magnifier and the Settings dialog. The start is in StartTests.
+''' Settings.xml is kept aside for each test and put back afterwards.
 ''' </summary>
 Public Class TrayAndSettingsTests
     Implements IDisposable
