@@ -915,10 +915,9 @@ Public Class frmStart
                 ' This keeps the index inside the clock image list.
                 If ImageListTime.Images.Count > intTimeImageIndex Then
                     Dim hIcon As IntPtr
-                    Using objImage As Image = ImageListTime.Images(intTimeImageIndex)
-                        Using objBitmap As New Bitmap(objImage)
-                            hIcon = objBitmap.GetHicon
-                        End Using
+                    ' The image list hands out a copy of its bitmap, which is disposed here.
+                    Using objBitmap As Bitmap = DirectCast(ImageListTime.Images(intTimeImageIndex), Bitmap)
+                        hIcon = objBitmap.GetHicon
                     End Using
                     NotifyIcon.Icon = Icon.FromHandle(hIcon)
                     If mhTimeIcon <> IntPtr.Zero Then

@@ -19,7 +19,7 @@ Public Class uctlColorButton
     End Sub
 
     Private Sub uctlColor_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
-        Using objPen As New System.Drawing.Pen(mobjColor), objBrush As System.Drawing.Brush = objPen.Brush
+        Using objBrush As New System.Drawing.SolidBrush(mobjColor)
             ' Swatch inset 3 px: at 18x18 the fill is 11x11.
             e.Graphics.FillRectangle(objBrush, 3, 3, Me.Width - 7, Me.Height - 7)
             e.Graphics.DrawRectangle(Pens.Black, 3, 3, Me.Width - 7, Me.Height - 7)

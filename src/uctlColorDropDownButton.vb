@@ -26,7 +26,7 @@ Public Class uctlColorDropDownButton
     End Sub
 
     Friend Overrides Sub OnPaintButton(ByVal g As System.Drawing.Graphics)
-        Using objPen As New System.Drawing.Pen(mobjColor), objBrush As System.Drawing.Brush = objPen.Brush
+        Using objBrush As New System.Drawing.SolidBrush(mobjColor)
             ' Fixed 16x15 swatch, not scaled to the control size.
             g.FillRectangle(objBrush, 3, 3, 16, 15)
             g.DrawRectangle(Pens.Black, 3, 3, 16, 15)
