@@ -184,6 +184,8 @@ Public Class EditorTests
                 Dim frmText As frmPropertiesText = Application.OpenForms.OfType(Of frmPropertiesText)().Single()
                 DialogWatcher.WaitFor(Function() False, 1)
                 Assert.True(frmText.Visible)
+                ' Each size is offered once
+                Assert.Equal(32, frmText.cmbSize.Items.Count)
                 frmText.txtText.Text = "Hello"
                 Application.DoEvents()
                 Dim blnBlue As Boolean

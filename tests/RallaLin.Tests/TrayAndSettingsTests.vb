@@ -284,6 +284,8 @@ Public Class TrayAndSettingsTests
                                               End Function), frm As New frmSettings
             Assert.Equal(DialogResult.OK, frm.ShowDialog())
             Assert.Empty(objWatcher.Messages)
+            ' The default text size list offers each size once
+            Assert.Equal(32, frm.cmbTextSize.Items.Count)
         End Using
 
         ' The next start reads it all back, the passwords with the same key.
