@@ -203,8 +203,9 @@ Public Class uctlSpiraTestServerControl
             'Verify that the object exists
             Try
 
-                'Check that the object exists
-                objSpiraTestService.RetrieveIncidentById(intObjectID)
+                'Check that the object exists; the service looks up incidents only, so other
+                ' types are checked by AddAttachment below
+                If intArtifactType = SpiraTestService.ArtifactType.Incident Then objSpiraTestService.RetrieveIncidentById(intObjectID)
 
             Catch ex As Exception
 

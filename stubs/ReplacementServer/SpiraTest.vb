@@ -66,14 +66,10 @@ Public Module basSpiraTest
                 End If
                 Return basSoap.LiteralResponse(NS, strOperation, "<ConnectToProjectResult>" & If(objProject Is Nothing, "false", "true") & "</ConnectToProjectResult>")
             Case "RetrieveIncidentById"
-                ' The program checks every artifact type with this call, so any artifact of the
-                ' connected project with this number is found.
+                ' Finds only an incident of the connected project.
                 Dim intID As Integer = ChildInt(objOperation, "incidentId")
-                Dim objArtifact As clsIssue
-                SyncLock basState.Lock
-                    objArtifact = basState.Issues.FirstOrDefault(Function(x) x.Tracker = "SpiraTest" AndAlso x.ID = intID AndAlso x.ProjectID = intProjectID)
-                End SyncLock
-                If objArtifact Is Nothing Then Return basSoap.Fault("The artifact " & intID & " could not be found in the current project.")
+                Dim objArtifact As clsIssue = basState.FindIssue("SpiraTest", intID, "Incident")
+                If objArtifact Is Nothing OrElse objArtifact.ProjectID <> intProjectID Then Return basSoap.Fault("The artifact " & intID & " could not be found in the current project.")
                 Dim objDataSet As New DataSet("IncidentData")
                 objDataSet.Namespace = "http://www.inflectra.com/SpiraTest/DataSets/IncidentDataSet.xsd"
                 Dim objTable As DataTable = objDataSet.Tables.Add("Incident")

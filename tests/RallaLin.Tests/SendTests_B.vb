@@ -262,6 +262,21 @@ Public Class SendTests_B
     End Sub
 
     <Fact>
+    Public Sub SpiraTest_IncidentNotFound_AttachesNothing()
+        ' Number 2 is a task, so no incident has it.
+        Dim intLines As Integer = SendHarness.Journal().Length
+        Dim objResult As SendHarness = SendHarness.Send(NewServer("SpiraTest", "/spira"),
+            Sub(ctl)
+                SendHarness.Find(Of ComboBox)(ctl, "cmbType").SelectedIndex = 0
+                SendHarness.Find(Of NumericUpDown)(ctl, "numAttachIssueID").Value = 2
+            End Sub, AddressOf Answer)
+
+        Assert.False(objResult.Success)
+        Assert.Contains(clsNLS.NLS.GetTranslation(274), Assert.Single(objResult.Messages))
+        Assert.Equal(intLines, SendHarness.Journal().Length)
+    End Sub
+
+    <Fact>
     Public Sub SpiraTest_WrongPassword_AsksAgain()
         Dim intLines As Integer = SendHarness.Journal().Length
         Dim objResult As SendHarness = SendHarness.Send(NewServer("SpiraTest", "/spira"), Nothing, AddressOf WrongPassword)
