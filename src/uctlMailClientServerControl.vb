@@ -78,7 +78,8 @@ Public Class uctlMailClientServerControl
 
             RaiseBeginSending(objServer.ServerName)
             ' GetImage is evaluated here on the UI thread; the mailing runs on a thread-pool
-            ' thread and SendCallback brings the result back.
+            ' thread, which hands the MAPI calls back to this thread, and SendCallback brings the
+            ' result back.
             mobjSend.BeginInvoke(GetImage, objServer, mobjSendCallback, Nothing)
 
         Catch ex As Exception
@@ -103,28 +104,31 @@ Public Class uctlMailClientServerControl
                     objImage.Save(file, Imaging.ImageFormat.Jpeg)
             End Select
 
-            ' LogonUI lets the mail client show its own logon; DownLoadMail False skips fetching
-            ' mail at sign-on.
-            AxMAPISession1.LogonUI = True
-            AxMAPISession1.DownLoadMail = False
-            AxMAPISession1.SignOn()
-            ' The message control must share the session ID before Compose.
-            AxMAPIMessages1.SessionID = AxMAPISession1.SessionID
-            AxMAPIMessages1.Compose()
-            AxMAPIMessages1.MsgNoteText = " "
-            AxMAPIMessages1.MsgSubject = ""
+            ' The MAPI controls belong to the UI thread that made them, so they are driven there.
+            Me.Invoke(New MethodInvoker(Sub()
+                ' LogonUI lets the mail client show its own logon; DownLoadMail False skips fetching
+                ' mail at sign-on.
+                AxMAPISession1.LogonUI = True
+                AxMAPISession1.DownLoadMail = False
+                AxMAPISession1.SignOn()
+                ' The message control must share the session ID before Compose.
+                AxMAPIMessages1.SessionID = AxMAPISession1.SessionID
+                AxMAPIMessages1.Compose()
+                AxMAPIMessages1.MsgNoteText = " "
+                AxMAPIMessages1.MsgSubject = ""
 
-            AxMAPIMessages1.AttachmentPathName = file
+                AxMAPIMessages1.AttachmentPathName = file
 
-            Try
-                ' Send(True) opens the client's compose window; errors from it, such as the user
-                ' cancelling, are swallowed so sign-off and cleanup still run.
-                AxMAPIMessages1.Send(True)
-            Catch ex As Exception
+                Try
+                    ' Send(True) opens the client's compose window; errors from it, such as the user
+                    ' cancelling, are swallowed so sign-off and cleanup still run.
+                    AxMAPIMessages1.Send(True)
+                Catch ex As Exception
 
-            End Try
+                End Try
 
-            AxMAPISession1.SignOff()
+                AxMAPISession1.SignOff()
+            End Sub))
 
             Dim files() As String
             ' Removes earlier temp images older than one hour; the one just attached stays because
