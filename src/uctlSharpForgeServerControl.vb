@@ -242,9 +242,8 @@ Public Class uctlSharpForgeServerControl
 
                                 Case enumSendType.AttachToWorkItem
 
-                                    ' mstrProjectCode is set only by SelectProject. Here it holds
-                                    ' the project from this control's last new-item send, or
-                                    ' Nothing if there was none.
+                                    ' The reply names the item's project, which replaces
+                                    ' mstrProjectCode for the link below.
                                     status = objWorkItems.AttachFileToExistingWorkItem(intWorkItemID, objProjectFile, strResponseMessage, Me.mstrProjectCode)
 
                             End Select
